@@ -1,0 +1,52 @@
+Partial Class CalCama
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents cbGas As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents tbQuantEvaporador As System.Windows.Forms.TextBox
+    Friend WithEvents tbMargemSeguranca As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents tbDescongelacaoDiaria As System.Windows.Forms.TextBox
+    Friend WithEvents tbFuncMotores As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents gbGamas As System.Windows.Forms.GroupBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents lbGamas2 As System.Windows.Forms.ListBox
+    Friend WithEvents lbGamas As System.Windows.Forms.ListBox
+    Friend WithEvents gbAparelhosGama As System.Windows.Forms.GroupBox
+    Friend WithEvents pbEvaporador As System.Windows.Forms.PictureBox
+    Friend WithEvents cbAparelhosGama As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lbAparelhosEscolhidos As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents dgGrid1 As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents tbBalancoProv_kcal As System.Windows.Forms.TextBox
+    Friend WithEvents tbBalancoProv_kW As System.Windows.Forms.TextBox
+    Friend WithEvents cbIsolamento As System.Windows.Forms.ComboBox
+    Friend WithEvents cbcres15 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbcres0 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbC3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbC2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbC1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbC0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents cbTempArHumidade As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lIluminacao As System.Windows.Forms.Label
+    Friend WithEvents cbDensCarga As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents lPessoas As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents tbTEPP As System.Windows.Forms.TextBox
+    Friend WithEvents tbPOTIL As System.Windows.Forms.TextBox
+    Friend WithEvents tbEntDiariaStandard10 As System.Windows.Forms.TextBox
+    Friend WithEvents lPessoasTempo As System.Windows.Forms.Label
+    Friend WithEvents cbTipoProduto As System.Windows.Forms.ComboBox
+End Class

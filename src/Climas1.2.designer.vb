@@ -1,0 +1,52 @@
+Partial Class Climas1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtfactor As System.Windows.Forms.TextBox
+    Friend WithEvents gbDados As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTtempint As System.Windows.Forms.TextBox
+    Friend WithEvents TxTpessoas As System.Windows.Forms.TextBox
+    Friend WithEvents Label4cl1 As System.Windows.Forms.Label
+    Friend WithEvents OpBantecamara As System.Windows.Forms.RadioButton
+    Friend WithEvents OpBsalacom As System.Windows.Forms.RadioButton
+    Friend WithEvents OpBcais As System.Windows.Forms.RadioButton
+    Friend WithEvents Opbcorredor As System.Windows.Forms.RadioButton
+    Friend WithEvents OpBsalasem As System.Windows.Forms.RadioButton
+    Friend WithEvents OpBoutros As System.Windows.Forms.RadioButton
+    Friend WithEvents L1GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents OpBtempconst As System.Windows.Forms.RadioButton
+    Friend WithEvents OpBtempvar As System.Windows.Forms.RadioButton
+    Friend WithEvents L1GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTespisotecto As System.Windows.Forms.TextBox
+    Friend WithEvents TxTespisooeste As System.Windows.Forms.TextBox
+    Friend WithEvents Label23cl1 As System.Windows.Forms.Label
+    Friend WithEvents Label21cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTespisonorte As System.Windows.Forms.TextBox
+    Friend WithEvents Label25cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTespisochao As System.Windows.Forms.TextBox
+    Friend WithEvents TxTespisoeste As System.Windows.Forms.TextBox
+    Friend WithEvents Label26cl1 As System.Windows.Forms.Label
+    Friend WithEvents Label24cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTespisosul As System.Windows.Forms.TextBox
+    Friend WithEvents Painelisovar As System.Windows.Forms.GroupBox
+    Friend WithEvents BtNform2cl1 As System.Windows.Forms.Button
+    Friend WithEvents bVoltarcl1 As System.Windows.Forms.Button
+    Friend WithEvents Label8cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTtemptecto As System.Windows.Forms.TextBox
+    Friend WithEvents TxTtempoeste As System.Windows.Forms.TextBox
+    Friend WithEvents Label9cl1 As System.Windows.Forms.Label
+    Friend WithEvents Label7cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTtempnorte As System.Windows.Forms.TextBox
+    Friend WithEvents Label11cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTtempchao As System.Windows.Forms.TextBox
+    Friend WithEvents TxTtempeste As System.Windows.Forms.TextBox
+    Friend WithEvents Label12cl1 As System.Windows.Forms.Label
+    Friend WithEvents Label10cl1 As System.Windows.Forms.Label
+    Friend WithEvents TxTtempsul As System.Windows.Forms.TextBox
+    Friend WithEvents Paineltempvar As System.Windows.Forms.GroupBox
+    Friend WithEvents BtNespisosim As System.Windows.Forms.RadioButton
+    Friend WithEvents BtNespisonao As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3cl1 As System.Windows.Forms.GroupBox
+End Class
