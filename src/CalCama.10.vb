@@ -76,9 +76,9 @@ Partial Public Class CalCama
                 ' Both language labels for electric defrost are accepted, so this test does not
                 ' depend on the language.
                 If cbDescongelacao.Text = "Eléctrica" Or cbDescongelacao.Text = "Electrical" Then
-                    cal_Unit_Dtmf = Decimal.Round(CTInterm + (ctm(a) * tbQuantEvaporador.Text) + (ctr(a) * tbQuantEvaporador.Text), 2)
+                    cal_Unit_Dtmf = Decimal.Round(CDec(CTInterm + (ctm(a) * tbQuantEvaporador.Text) + (ctr(a) * tbQuantEvaporador.Text)), 2)
                 Else
-                    cal_Unit_Dtmf = Decimal.Round(CTInterm + (ctm(a) * tbQuantEvaporador.Text), 2)
+                    cal_Unit_Dtmf = Decimal.Round(CDec(CTInterm + (ctm(a) * tbQuantEvaporador.Text)), 2)
                 End If
 
                 '1. CALCULO DO BALANÇO TÉRMICO

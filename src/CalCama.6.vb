@@ -124,8 +124,8 @@ Partial Public Class CalCama
 
                 ' Volume and area use the dimensions as typed, not the thickness-adjusted Tosco
                 ' values set above.
-                tbVolume.Text = Decimal.Round(oCalCam.CalculaVolume(CDbl(tbToscoComp.Text), CDbl(tbToscoLarg.Text), CDbl(tbToscoAlt.Text)), 2)
-                tbArea.Text = Decimal.Round(oCalCam.CalculaArea(CDbl(tbToscoComp.Text), CDbl(tbToscoLarg.Text)), 2)
+                tbVolume.Text = Decimal.Round(CDec(oCalCam.CalculaVolume(CDbl(tbToscoComp.Text), CDbl(tbToscoLarg.Text), CDbl(tbToscoAlt.Text))), 2)
+                tbArea.Text = Decimal.Round(CDec(oCalCam.CalculaArea(CDbl(tbToscoComp.Text), CDbl(tbToscoLarg.Text))), 2)
 
                 If MenuInicial.projecto = "AR" Or MenuInicial.projecto = "CR" Then
                     ' AR and CR projects need a non-zero quantity per cycle before any load is
@@ -440,11 +440,11 @@ Partial Public Class CalCama
         ' The divisor is tbTempFuncComp minus 3, e.g. 18000 / (21 - 3) = 1000. A value of exactly
         ' 3 makes the divisor zero, and the infinite result cannot be converted to Decimal, so an
         ' exception is raised.
-        tbBalancoProv_kcal.Text = Decimal.Round(CTInterm / (Convert.ToDouble(tbTempFuncComp.Text) - 3), 2)
+        tbBalancoProv_kcal.Text = Decimal.Round(CDec(CTInterm / (Convert.ToDouble(tbTempFuncComp.Text) - 3)), 2)
         ' The kW figure is taken from the already rounded kcal text, not from CTInterm, so it
         ' inherits the two-decimal rounding. For example, 1000 kcal gives 1.16 kW.
         tbBalancoProv_kW_conta = Convert.ToDouble(tbBalancoProv_kcal.Text) * 0.0011638944444
-        tbBalancoProv_kW.Text = Decimal.Round(tbBalancoProv_kW_conta, 2)
+        tbBalancoProv_kW.Text = Decimal.Round(CDec(tbBalancoProv_kW_conta), 2)
 
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class Climas1
     Inherits System.Windows.Forms.Form
 
-    Private validar As Validar
+    Private validar As New Validar
 
 
     ''' <summary>

@@ -355,9 +355,9 @@ Public Class Climas2
 
             ' The daily load plus the margin, spread over the compressor running hours. For
             ' example, 120000 Wh × 1.15 / 16 h = 8625 W.
-            balanco_termico = Decimal.Round(balanco_termico_parcial * (1 + (tbMargemSeguranca.Text / 100)) / Climas1.tbTempFuncComp.Text, 2)
+            balanco_termico = Decimal.Round(CDec(balanco_termico_parcial * (1 + (tbMargemSeguranca.Text / 100)) / Climas1.tbTempFuncComp.Text), 2)
 
-            DTCorrigido = Decimal.Round(balanco_termico * Climas1.cbDT1.Text / potencia_nom, 1)
+            DTCorrigido = Decimal.Round(CDec(balanco_termico * Climas1.cbDT1.Text / potencia_nom), 1)
 
             ' The limits are in kW because "W pretendido" is stored in kW. For 8625 W, inf 0.8 and
             ' sup 1.2 give 6.90 and 10.35.

@@ -135,7 +135,7 @@ Public Class Embalagem
 
     Private Sub tbCPEMB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbCPEMB.KeyPress
         ' Allows the decimal separator held in CalCam, since specific heat takes fractions.
-        If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack And e.KeyChar <> CalCam.separator Then
+        If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack And e.KeyChar <> CalCama.separator Then
             e.Handled = True
         End If
     End Sub

@@ -1,0 +1,42 @@
+''' <summary>Jobs 1 and 2: the start and the serial registration (Login).</summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub WithSerial_MainShowsStartMenuWithLanguageTexts()
+        Dim main = UI.Start("any-serial")
+        UI.Run(Sub()
+                   Dim menu = UI.Forms.MenuInicial
+                   Assert.True(menu.Visible)
+                   Assert.Same(main, menu.MdiParent)
+                   Dim expected = Main.DS_Main.Tables(0).Select("Label = 'rbArrefRapido'")(0)(Main.language).ToString()
+                   Assert.Equal(expected, menu.rbArrefRapido.Text)
+                   Assert.NotEqual("", expected)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutSerial_LoginRefusesWrongSerialAndWritesNothing()
+        Dim shown As Boolean = False
+        UI.OnDialog = Sub(f)
+                          Dim login = TryCast(f, Login)
+                          If login Is Nothing Then Return
+                          If Not shown Then
+                              shown = True
+                              login.TextBox1.Text = "WRONG-123"
+                              login.OK.PerformClick()
+                          Else
+                              login.Close()
+                          End If
+                      End Sub
+        Try
+            UI.Start(Nothing)
+        Finally
+            UI.OnDialog = Nothing
+        End Try
+        Assert.True(shown)
+        Assert.Single(UI.Messages)
+        Assert.Null(UI.Serial())
+        Assert.False(UI.Run(Function() UI.Forms.m_MenuInicial IsNot Nothing AndAlso UI.Forms.MenuInicial.Visible))
+    End Sub
+
+End Class
