@@ -106,7 +106,7 @@ Partial Public Class CalCam4
                     dt = CDbl(myDataSet.Tables(0).Rows(0).Item(0).ToString)
 
                 Catch ex As Exception
-                    MsgBox(ex, MsgBoxStyle.Exclamation, "erro a escolher tabela!")
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "erro a escolher tabela!")
                 End Try
 
                 ' The loop stops at the first matching model, even if its query failed.
@@ -114,7 +114,7 @@ Partial Public Class CalCam4
             End If
         Next
 
-        Return 0
+        Return dt
 
     End Function
 
@@ -137,9 +137,9 @@ Partial Public Class CalCam4
             MyConnection.Close()
             ' Any failure here (no ID, no row, empty photo field, missing file) falls back to
             ' NoImg.jpg. The .\Img paths resolve against the process's current directory.
-            Me.pbEvaporador.Image = Image.FromFile(".\Img\" & myDataSet.Tables(0).Rows(0).Item(0))
+            Me.pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", myDataSet.Tables(0).Rows(0).Item(0)))
         Catch ex As Exception
-            Me.pbEvaporador.Image = Image.FromFile(".\Img\NoImg.jpg")
+            Me.pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", "NoImg.jpg"))
         End Try
 
     End Sub
@@ -377,7 +377,7 @@ Partial Public Class CalCam4
             Next
         End If
 
-        If tbR1_Select.Text < tbR1_085.Text Or tbR1_Select.Text > tbR1_115.Text Then
+        If CDbl(tbR1_Select.Text) < CDbl(tbR1_085.Text) Or CDbl(tbR1_Select.Text) > CDbl(tbR1_115.Text) Then
             lblR1_Select.BackColor = Color.Red
             ' foradosvalores is never reset in this class, so the message and the wrong symbol
             ' appear once per form instance. Later out-of-range results only turn the label red
@@ -385,11 +385,11 @@ Partial Public Class CalCam4
             If Not foradosvalores Then
                 If Main.language = "PT" Then MsgBox("Selecção fora dos valores médios. Consulte a Norvento!", MsgBoxStyle.Exclamation, AcceptButton) Else MsgBox("Selection outside of the averages. Consult Norvento!", MsgBoxStyle.Exclamation, AcceptButton)
                 foradosvalores = True
-                If Main.language = "PT" Then Me.PictureBox1.Image = Image.FromFile(".\Img\Symbol_Wrong.png") Else Me.PictureBox1.Image = Image.FromFile(".\Img\Symbol_Wrong_EN.png")
+                If Main.language = "PT" Then Me.PictureBox1.Image = Image.FromFile(IO.Path.Combine("Img", "Symbol_Wrong.png")) Else Me.PictureBox1.Image = Image.FromFile(IO.Path.Combine("Img", "Symbol_Wrong_EN.png"))
             End If
         Else
             lblR1_Select.BackColor = Color.Green
-            Me.PictureBox1.Image = Image.FromFile(".\Img\Symbol_OK.png")
+            Me.PictureBox1.Image = Image.FromFile(IO.Path.Combine("Img", "Symbol_OK.png"))
         End If
 
     End Sub

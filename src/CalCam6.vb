@@ -119,9 +119,9 @@ Public Class CalCam6
         ' text, including empty, sends the model to the report as typed (Else branch).
         If CalCama.cbDescongelacao.Text = electrica Or CalCama.cbDescongelacao.Text = gasquente Or CalCama.cbDescongelacao.Text = agua Then
 
-            ' Declared As Object, so the Split calls below are resolved at run time, not at
-            ' compile time.
-            Dim evaporador As Object = CalCam4.cbEvaporador.Text
+            ' Declared As String, so the Split calls below bind at compile time to Split(ParamArray Char()):
+            ' each separator text splits at its first character, "/".
+            Dim evaporador As String = CalCam4.cbEvaporador.Text
             Dim strSplit() As String = evaporador.Split(" ")
             ' 1-based index of the current piece. It lets the first, second and later pieces be
             ' treated differently.

@@ -110,7 +110,7 @@ Partial Public Class CalCama
         Catch ex As Exception
             ' If anything throws after evap_DT was found, testa_dtmf keeps its value from the
             ' previous call.
-            MsgBox(ex, MsgBoxStyle.Exclamation, "erro dtmf2!")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "erro dtmf2!")
         End Try
 
 
@@ -244,7 +244,7 @@ Partial Public Class CalCama
 
             End If
         Catch ex As Exception
-            MsgBox(ex, MsgBoxStyle.Exclamation, "erro a escolher tabela!")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "erro a escolher tabela!")
         End Try
 
     End Function

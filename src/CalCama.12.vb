@@ -212,11 +212,11 @@ Partial Public Class CalCama
             MyConnection.Close()
             ' The path is relative to the working directory, and the file name comes from the
             ' EvapFoto column.
-            pbEvaporador.Image = Image.FromFile(".\Img\" & ds.Tables(0).Rows(0)(0))
+            pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", ds.Tables(0).Rows(0)(0)))
         Catch ex As Exception
             ' Any failure shows NoImg.jpg from the same folder, including a missing row, a null
             ' name or a missing file.
-            pbEvaporador.Image = Image.FromFile(".\Img\NoImg.jpg")
+            pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", "NoImg.jpg"))
         End Try
     End Sub
 

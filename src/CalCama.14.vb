@@ -12,9 +12,9 @@ Partial Public Class CalCama
         MatOeste = cbIsolamento.Text
         MatTecto = cbIsolamento.Text
 
-        ' The floor gets the material only for this exact Portuguese construction text. Any other
+        ' The floor gets the material only for the insulated-floor construction text. Any other
         ' construction text leaves the floor as "Sem Isolamento".
-        If cbTipoConstrucao.Text = "Painel com Chão Isolado" Then
+        If cbTipoConstrucao.Text = "Painel com Chão Isolado" Or cbTipoConstrucao.Text = "Floor Panel insulated" Then
             MatChao = cbIsolamento.Text
         Else
             MatChao = "Sem Isolamento"

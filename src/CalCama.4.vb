@@ -14,7 +14,7 @@ Partial Public Class CalCama
     Private Sub tbToscoAlt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbToscoAlt.Leave
         If tbToscoAlt.Text <> "" Then
             If validar.valida_numeric(tbToscoAlt.Text) = True Then
-                If CDbl(tbToscoAlt.Text) < 0 Then
+                If CDbl(tbToscoAlt.Text) <= 0 Then
                     tbToscoAlt.BackColor = Color.Silver
                     tbToscoAlt.Focus()
                     tbToscoAlt.Text = ""

@@ -71,7 +71,7 @@ Public Class Calcam5
         ' model text. Any other defrost value sends the model text unchanged. The captions
         ' compared here follow the current language.
         If CalCama.cbDescongelacao.Text = PF Or CalCama.cbDescongelacao.Text = gas_quente Or CalCama.cbDescongelacao.Text = desc Then
-            Dim separator As Object = CalCam4.cbEvaporador.Text
+            Dim separator As String = CalCam4.cbEvaporador.Text
             Dim subs() As String = separator.Split(" ")
             Dim pos As Integer = 0
             If CalCama.cbDescongelacao.Text = PF Then

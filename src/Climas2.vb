@@ -48,9 +48,9 @@ Public Class Climas2
             largura = Decimal.Round(CDec(Climas1.txtLargura.Text - (Climas1.TxTespiso.Text * 2 / 1000)), 2)
             altura = Decimal.Round(CDec(Climas1.txtAltura.Text - (Climas1.TxTespiso.Text * 2 / 1000)), 2)
         Else
-            comprimento = Decimal.Round(CDec(Climas1.txtComprimento.Text - ((Climas1.TxTespisonorte.Text + Climas1.TxTespisosul.Text) / 1000)), 2)
-            largura = Decimal.Round(CDec(Climas1.txtLargura.Text - ((Climas1.TxTespisooeste.Text + Climas1.TxTespisoeste.Text) / 1000)), 2)
-            altura = Decimal.Round(CDec(Climas1.txtAltura.Text - ((Climas1.TxTespisotecto.Text + Climas1.TxTespisochao.Text) / 1000)), 2)
+            comprimento = Decimal.Round(CDec(Climas1.txtComprimento.Text - ((CDbl(Climas1.TxTespisonorte.Text) + CDbl(Climas1.TxTespisosul.Text)) / 1000)), 2)
+            largura = Decimal.Round(CDec(Climas1.txtLargura.Text - ((CDbl(Climas1.TxTespisooeste.Text) + CDbl(Climas1.TxTespisoeste.Text)) / 1000)), 2)
+            altura = Decimal.Round(CDec(Climas1.txtAltura.Text - ((CDbl(Climas1.TxTespisotecto.Text) + CDbl(Climas1.TxTespisochao.Text)) / 1000)), 2)
         End If
         tbArea.Text = Decimal.Round(CDec(comprimento * largura), 2)
         tbVolume.Text = Decimal.Round(CDec(comprimento * largura * altura), 2)
@@ -252,9 +252,9 @@ Public Class Climas2
 
         conex = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PrmPathExcelFile & ";Jet OLEDB:Database Password=" & "DB_PASSWORD_PLACEHOLDER" & ";")
 
-        ' For "Qs Seco", the dry capacity is computed in the query, so column 2 is already
+        ' For "Qs Seco" ("Qs Dry" in English), the dry capacity is computed in the query, so column 2 is already
         ' corrected.
-        If Climas1.QS = "Qs Seco" Then
+        If Climas1.QS = "Qs Seco" Or Climas1.QS = "Qs Dry" Then
             MyCommand = New OleDb.OleDbDataAdapter("select Range, Model, round (QS1/1.35,2) , Fins_Space, round (Surface,2), round (Vol_Int,2), AirVolume, Vent_nr, Vent_dia, Vent_pot, Surface, AirVolume, correction from COBRE order by correction, range", conex)
         Else
             MyCommand = New OleDb.OleDbDataAdapter("select Range, Model, QS1 , Fins_Space, round (Surface,2), round (Vol_Int,2), AirVolume, Vent_nr, Vent_dia, Vent_pot, Surface, AirVolume, correction from COBRE order by correction, range", conex)
@@ -395,7 +395,7 @@ Public Class Climas2
             mydataadapter = New OleDbDataAdapter("select K" & colunaDT & " from CK1 where temperatura = ?", MyConnection)
             mydataadapter.SelectCommand.Parameters.AddWithValue("?", Val(Climas1.TxTtempint.Text))
         Catch ex As Exception
-            MsgBox(ex, MsgBoxStyle.OkCancel, "Erro no Evap_DT_pretendido")
+            MsgBox(ex.Message, MsgBoxStyle.OkCancel, "Erro no Evap_DT_pretendido")
         End Try
 
         mydataadapter.TableMappings.Add("Table", "Excel")
@@ -532,10 +532,10 @@ Public Class Climas2
             MyConnection.Close()
             ' The photo file is looked up under Img relative to the current directory. Any
             ' failure, including no matching range, shows NoImg.jpg.
-            pbEvaporador.Image = Image.FromFile(".\Img\" & dsImg.Tables(0).Rows(0).Item(0))
+            pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", dsImg.Tables(0).Rows(0).Item(0)))
 
         Catch ex As Exception
-            pbEvaporador.Image = Image.FromFile(".\Img\NoImg.jpg")
+            pbEvaporador.Image = Image.FromFile(IO.Path.Combine("Img", "NoImg.jpg"))
         End Try
     End Sub
 

@@ -52,40 +52,40 @@ Public Class Esp_NaoUniforme
         tbEspTecto.Text = CalCama.EspTecto
         tbEspChao.Text = CalCama.EspChao
 
-        ' A face whose material is "Sem Isolamento" has no insulation, so its thickness is forced
+        ' A face whose material is "Sem Isolamento" ("No Insulation") has no insulation, so its thickness is forced
         ' to 0. The integer is implicitly converted to the string "0".
         If CalCama.Isol = True Then
-            If CalCama.MatChao = "Sem Isolamento" Then
+            If CalCama.MatChao = "Sem Isolamento" Or CalCama.MatChao = "No Insulation" Then
                 tbEspChao.Text = 0
                 tbEspChao.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatTecto = "Sem Isolamento" Then
+            If CalCama.MatTecto = "Sem Isolamento" Or CalCama.MatTecto = "No Insulation" Then
                 tbEspTecto.Text = 0
                 tbEspTecto.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatNorte = "Sem Isolamento" Then
+            If CalCama.MatNorte = "Sem Isolamento" Or CalCama.MatNorte = "No Insulation" Then
                 tbEspNorte.Text = 0
                 tbEspNorte.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatSul = "Sem Isolamento" Then
+            If CalCama.MatSul = "Sem Isolamento" Or CalCama.MatSul = "No Insulation" Then
                 tbEspSul.Text = 0
                 tbEspSul.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatOeste = "Sem Isolamento" Then
+            If CalCama.MatOeste = "Sem Isolamento" Or CalCama.MatOeste = "No Insulation" Then
                 tbEspOeste.Text = 0
                 tbEspOeste.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatEste = "Sem Isolamento" Then
+            If CalCama.MatEste = "Sem Isolamento" Or CalCama.MatEste = "No Insulation" Then
                 tbEspEste.Text = 0
                 tbEspEste.Focus()
             End If
@@ -94,37 +94,37 @@ Public Class Esp_NaoUniforme
             ' This second pass runs after the zeroing pass above. Its conditions are the
             ' complement of those, so with Isol True each face ends either at 0 or at the common
             ' thickness from CalCama.tbEspessura, never both.
-            If CalCama.MatChao <> "Sem Isolamento" Then
+            If CalCama.MatChao <> "Sem Isolamento" And CalCama.MatChao <> "No Insulation" Then
                 tbEspChao.Text = CalCama.tbEspessura.Text
                 tbEspChao.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatTecto <> "Sem Isolamento" Then
+            If CalCama.MatTecto <> "Sem Isolamento" And CalCama.MatTecto <> "No Insulation" Then
                 tbEspTecto.Text = CalCama.tbEspessura.Text
                 tbEspTecto.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatNorte <> "Sem Isolamento" Then
+            If CalCama.MatNorte <> "Sem Isolamento" And CalCama.MatNorte <> "No Insulation" Then
                 tbEspNorte.Text = CalCama.tbEspessura.Text
                 tbEspNorte.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatSul <> "Sem Isolamento" Then
+            If CalCama.MatSul <> "Sem Isolamento" And CalCama.MatSul <> "No Insulation" Then
                 tbEspSul.Text = CalCama.tbEspessura.Text
                 tbEspSul.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatOeste <> "Sem Isolamento" Then
+            If CalCama.MatOeste <> "Sem Isolamento" And CalCama.MatOeste <> "No Insulation" Then
                 tbEspOeste.Text = CalCama.tbEspessura.Text
                 tbEspOeste.Focus()
             End If
         End If
         If CalCama.Isol = True Then
-            If CalCama.MatEste <> "Sem Isolamento" Then
+            If CalCama.MatEste <> "Sem Isolamento" And CalCama.MatEste <> "No Insulation" Then
                 tbEspEste.Text = CalCama.tbEspessura.Text
                 tbEspEste.Focus()
             End If
