@@ -5,7 +5,7 @@ Imports System.Threading
 ''' Runs the program's forms on one thread of their own with a message loop, as the program does
 ''' (its default form instances belong to the thread that made them), and answers the modal
 ''' windows they open: a message box is recorded and answered, any other modal form is handed to
-''' OnDialog.
+''' OnDialog, or closed when there is none.
 ''' </summary>
 Public Module UI
     Public ReadOnly Messages As New List(Of String)
@@ -14,18 +14,21 @@ Public Module UI
     Public OnDialog As Action(Of Form)
     Public ReadOnly RegistryFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "calcam-tests-registry-" & Process.GetCurrentProcess().Id)
     Private context As SynchronizationContext
+    Private ReadOnly handling As New HashSet(Of Form)
 
     Sub New()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", RegistryFolder)
         ' The program finds its data beside the entry assembly; make that the test assembly.
         AppDomain.CurrentDomain.ExecuteAssembly(GetType(UI).Assembly.Location)
+        ' The forms' thread touches none of this module's fields before this constructor ends.
         Dim ready As New ManualResetEvent(False)
+        Dim formsContext As SynchronizationContext = Nothing
         Dim thread As New Thread(
             Sub()
-                context = New WindowsFormsSynchronizationContext()
-                SynchronizationContext.SetSynchronizationContext(context)
+                formsContext = New WindowsFormsSynchronizationContext()
+                SynchronizationContext.SetSynchronizationContext(formsContext)
                 Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-                AddHandler timer.Tick, AddressOf AnswerDialogs
+                AddHandler timer.Tick, Sub(s, e) AnswerDialogs()
                 timer.Start()
                 ready.Set()
                 Application.Run()
@@ -34,17 +37,25 @@ Public Module UI
         thread.IsBackground = True
         thread.Start()
         ready.WaitOne()
+        context = formsContext
     End Sub
 
-    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AnswerDialogs()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Not f.Modal Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Dim button As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = Answer)
                 If button IsNot Nothing Then button.PerformClick() Else f.Close()
-            ElseIf OnDialog IsNot Nothing Then
-                OnDialog(f)
+            ElseIf handling.Add(f) Then
+                ' Answered after this tick returns, so that a window it opens in turn is answered too.
+                f.BeginInvoke(Sub()
+                                  Try
+                                      If OnDialog IsNot Nothing Then OnDialog(f) Else f.Close()
+                                  Finally
+                                      handling.Remove(f)
+                                  End Try
+                              End Sub)
             End If
         Next
     End Sub
