@@ -87,6 +87,12 @@ Public Module UI
         End Get
     End Property
 
+    ''' <summary>Types the text into the box and leaves it, as a person does before moving on.</summary>
+    Public Sub Type(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Sets or removes the installation's serial in the test's own registry.</summary>
     Public Sub SetSerial(ByVal serial As String)
         Dim key = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\CalCamGarnotra")
