@@ -2,7 +2,6 @@
 ' Only the members the program calls. A ReportDocument keeps the file it was loaded from, its data
 ' connections and the values applied to its parameters; the CrystalReportViewer shows, once its
 ' ReportSource is set, the report file's name and each parameter's name and value as text.
-Imports System.ComponentModel
 
 Namespace Global.CrystalDecisions.Shared
 
@@ -115,7 +114,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportDocument
-        Inherits Component
+        Inherits System.ComponentModel.Component
 
         Public ReadOnly Property FileName As String
         Public ReadOnly Property DataDefinition As New DataDefinition

@@ -3,7 +3,6 @@
 ' once per process, into an in-memory SQLite database from the SQL script beside it with the same
 ' base name (Calcam.mdb -> Calcam.sql); the queries are handed on to SQLite through Mono.Data.Sqlite.
 ' The file name is found without regard to "\" or case; the password is ignored.
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

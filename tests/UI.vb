@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the program's forms on one thread of their own with a message loop, as the program does
 ''' (its default form instances belong to the thread that made them), and answers the modal
