@@ -40,7 +40,7 @@ Public Class ClimasTests
 
                    ' 2 units; balance (57196 + 2*fan W*24)*1.15/24: fan 70 W -> 2901.64, 105 W -> 2982.14.
                    ' Kept when 0.8 < 2*QS1/1.35 [kW] / balance [kW] < 1.2; AMBIENTE (Correction 9):
-                   ' 137-2: 2*1.01 = 2.02 <= 2.32; 172-2: 2*1.27 = 2.54; 192-2: 2*1.42 = 2.84; 215-2: 2*1.59 = 3.18;
+                   ' 153-2 and smaller: 2*1.13 = 2.26 <= 2.32; 172-2: 2*1.27 = 2.54; 192-2: 2*1.42 = 2.84; 215-2: 2*1.59 = 3.18;
                    ' 241-3: 2*1.79 = 3.58 >= 2.98214*1.2 = 3.58. DT = balance*10/(2*QS).
                    UI.Type(c2.TxTnevap, "2")
                    Assert.Equal("AMBIENTE 172-2/1.27/11.4 AMBIENTE 192-2/1.42/10.2 AMBIENTE 215-2/1.59/9.1", Models(c2))
