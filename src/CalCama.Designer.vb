@@ -1778,7 +1778,7 @@ Partial Class CalCama
         Me.dgGrid1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         Me.dgGrid1.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.dgGrid1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.dgGrid1.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
+        Me.dgGrid1.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Single
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.MidnightBlue
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -2051,7 +2051,7 @@ Partial Class CalCama
         Me.dgGrid2.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         Me.dgGrid2.BackgroundColor = System.Drawing.Color.GhostWhite
         Me.dgGrid2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.dgGrid2.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
+        Me.dgGrid2.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Single
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle5.BackColor = System.Drawing.Color.Tan
         DataGridViewCellStyle5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -1114,7 +1114,7 @@ Partial Class Climas2
         Me.dgGrid1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         Me.dgGrid1.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.dgGrid1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.dgGrid1.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
+        Me.dgGrid1.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Single
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle8.BackColor = System.Drawing.Color.MidnightBlue
         DataGridViewCellStyle8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
