@@ -330,6 +330,8 @@ Partial Public Class CalCama
             DS_DensCarga.Clear()
             DS_DensCarga.Tables(0).Dispose()
         Next
+        ' A bound combo takes no added items: unbind it first, as cbDensCarga_GotFocus does.
+        cbDensCarga.DataSource = Nothing
         cbDensCarga.Items.Add(Nova_DensCarga.tbDensCarga.Text)
         ' Drops the entry at index 0 whenever there is more than one entry.
         If cbDensCarga.Items.Count > 1 Then

@@ -13,11 +13,13 @@ Partial Public Class CalCama
         MatTecto = cbIsolamento.Text
 
         ' The floor gets the material only for the insulated-floor construction text. Any other
-        ' construction text leaves the floor as "Sem Isolamento".
+        ' construction text leaves the floor as "Sem Isolamento" ("No Insulation").
         If cbTipoConstrucao.Text = "Painel com Chão Isolado" Or cbTipoConstrucao.Text = "Floor Panel insulated" Then
             MatChao = cbIsolamento.Text
-        Else
+        ElseIf Main.language = "PT" Then
             MatChao = "Sem Isolamento"
+        Else
+            MatChao = "No Insulation"
         End If
         ' Label of the insulated-floor construction in the current language. It is compared with
         ' cbTipoConstrucao.Text further down.

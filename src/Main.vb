@@ -163,8 +163,7 @@ Public Class Main
         Me.Close()
     End Sub
     Private Sub LogOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogOutToolStripMenuItem.Click
-        ' Only "PT" and "EN" ask for confirmation and close the child windows. With "ES" or "DE"
-        ' neither branch runs, no window is closed, and only languages runs below.
+        ' "PT" asks in Portuguese; every other language asks in English, as the other messages do.
         If language = "PT" Then
             Dim resposta As DialogResult = MsgBox("Atenção! Perderá todos os dados já introduzidos!", MsgBoxStyle.OkCancel + MsgBoxStyle.DefaultButton1, "Novo Cálculo")
             ' MsgBox returns a MsgBoxResult that is stored as a DialogResult. DialogResult.OK and
@@ -198,7 +197,7 @@ Public Class Main
                 p.Visible = True
             Else
             End If
-        ElseIf language = "EN" Then
+        Else
 
             ' Same steps as the Portuguese branch, with the English message and title.
             Dim resposta As DialogResult = MsgBox("Caution! All data already introduced will be lost!", MsgBoxStyle.OkCancel + MsgBoxStyle.DefaultButton1, "New Calculation")

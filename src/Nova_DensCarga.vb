@@ -1,9 +1,9 @@
 Public Class Nova_DensCarga
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4dc.Click
-        ' Hide rather than Close keeps this instance alive, so the caller can still read
-        ' tbDensCarga after Ok.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog keeps this instance alive, so the caller can still
+        ' read tbDensCarga after Ok. (Hide left CalCama disabled under Mono.)
+        Me.Close()
     End Sub
 
     Private Sub Nova_DensCarga_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
