@@ -15,13 +15,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub WithoutSerial_LoginRefusesWrongSerialAndWritesNothing()
+    Public Sub WithoutSerial_LoginAsksToFillTheBoxRefusesWrongSerialAndWritesNothing()
         Dim shown As Boolean = False
         UI.OnDialog = Sub(f)
                           Dim login = TryCast(f, Login)
                           If login Is Nothing Then Return
                           If Not shown Then
                               shown = True
+                              login.OK.PerformClick()
                               login.TextBox1.Text = "WRONG-123"
                               login.OK.PerformClick()
                           Else
@@ -34,7 +35,9 @@ Public Class StartTests
             UI.OnDialog = Nothing
         End Try
         Assert.True(shown)
-        Assert.Single(UI.Messages)
+        ' The empty box is asked to be filled; the wrong serial is refused (no serial ships).
+        Assert.Equal(2, UI.Messages.Count)
+        Assert.Contains("preencher", UI.Messages(0))
         Assert.Null(UI.Serial())
         Assert.False(UI.Run(Function() UI.Forms.m_MenuInicial IsNot Nothing AndAlso UI.Forms.MenuInicial.Visible))
     End Sub
