@@ -13,20 +13,12 @@ Namespace Global.CrystalDecisions.Shared
         Inherits List(Of ParameterDiscreteValue)
     End Class
 
+    ''' <summary>A report's data connection; the stand-in reads no data through it.</summary>
     Public Class ConnectionInfo
-        Public Property ServerName As String
-        Public Property DatabaseName As String
-        Public Property UserID As String
-        Public Property Password As String
-
         Public Sub SetConnection(ByVal server As String, ByVal database As String, ByVal integratedSecurity As Boolean)
-            ServerName = server
-            DatabaseName = database
         End Sub
 
         Public Sub SetLogon(ByVal user As String, ByVal password As String)
-            UserID = user
-            Me.Password = password
         End Sub
     End Class
 

@@ -7,33 +7,16 @@
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
 
         Private Shared ReadOnly databases As New Dictionary(Of String, SqliteConnection)(StringComparer.OrdinalIgnoreCase)
-        Private m_state As ConnectionState = ConnectionState.Closed
-
-        Public Property ConnectionString As String
+        Private ReadOnly ConnectionString As String
 
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
         End Sub
 
-        Public ReadOnly Property State As ConnectionState
-            Get
-                Return m_state
-            End Get
-        End Property
-
-        Public Sub Open()
-            m_state = ConnectionState.Open
-        End Sub
-
+        ''' <summary>The databases stay loaded for the process; closing a connection has nothing to release.</summary>
         Public Sub Close()
-            m_state = ConnectionState.Closed
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
 
         ''' <summary>The SQLite database loaded from the script that stands for the connection's .mdb.</summary>
