@@ -122,7 +122,9 @@ Public Class BD
     ''' </summary>
     Public Function num_linhas(ByVal strSQL As String) As Integer
         Try
-            Return sqlQuery(strSQL).Tables(0).Rows.Count
+            Dim ds As DataSet = sqlQuery(strSQL)
+            If ds.Tables.Count = 0 Then Return 0
+            Return ds.Tables(0).Rows.Count
         Catch ex As SqlClient.SqlException
             MsgBox(ex)
         End Try
@@ -147,7 +149,9 @@ Public Class BD
             Try
                 Dim cmd As New SqlClient.SqlCommand(nomeProc, conn)
                 cmd.CommandType = CommandType.StoredProcedure
-                cmd.Parameters.Add(paraEntrada)
+                For Each p As SqlClient.SqlParameter In paraEntrada
+                    cmd.Parameters.Add(DirectCast(DirectCast(p, ICloneable).Clone(), SqlClient.SqlParameter))
+                Next
                 ' On success conn is not closed here; the next connectDB sees it Open and reuses
                 ' it.
                 cmd.ExecuteNonQuery()
