@@ -159,7 +159,7 @@ Partial Public Class CalCama
         cbDTm.ValueMember = DS_dtm.Tables(0).Columns(0).ColumnName
 
         ' This reads tunel and cbSeleccao.Text, so both must be set before the call. The tunnel
-        ' branch for non-CF projects tests "DT1", while every other branch tests "DTm".
+        ' branch for non-CF projects tests "DTm", like every other branch.
         If tunel = 1 Then
             If MenuInicial.projecto = "CF" Then
                 If cbSeleccao.Text = "DTm" Then
@@ -168,7 +168,7 @@ Partial Public Class CalCama
                     cbDTm.Text = 7
                 End If
             Else
-                If cbSeleccao.Text = "DT1" Then
+                If cbSeleccao.Text = "DTm" Then
                     cbDTm.Text = 5
                 Else
                     cbDTm.Text = 6
