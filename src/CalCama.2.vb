@@ -131,9 +131,9 @@ Partial Public Class CalCama
 
         RadioButton2.Checked = True
 
-        ' Load densities are only loaded for AR, CR and V projects, the same ones whose density
-        ' controls are disabled above.
-        If MenuInicial.projecto = "AR" Or MenuInicial.projecto = "CR" Or MenuInicial.projecto = "V" Then Call carrega_DensCarga()
+        ' Load densities are only loaded for projects other than AR, CR and V, the same ones whose
+        ' density controls are enabled above.
+        If Not (MenuInicial.projecto = "AR" Or MenuInicial.projecto = "CR" Or MenuInicial.projecto = "V") Then Call carrega_DensCarga()
         Call carrega_orientacao()
         Call carrega_seleccao()
         Call carrega_servico()
