@@ -328,6 +328,9 @@ Partial Public Class CalCama
 
                 ' Values under 1 are cleared with a message. 1 and above are accepted.
                 If CDbl(tbFACCAR.Text) < 1 Then
+                    todos_os_campos = False
+                    bCalcular.Visible = False
+                    tbFACCAR.BackColor = Color.Silver
                     tbFACCAR.Focus()
                     tbFACCAR.Clear()
                     If language = "PT" Then
@@ -370,6 +373,8 @@ Partial Public Class CalCama
                 ' The accepted range is above 0 up to and including 99. For example, 0, -2 and
                 ' 99.5 are rejected and the box is emptied.
                 If CDbl(tbToscoComp.Text) <= 0 Then
+                    CalcComp = False
+                    bCalcular.Visible = False
                     tbToscoComp.BackColor = Color.Silver
                     tbToscoComp.Focus()
                     tbToscoComp.Text = ""
@@ -379,6 +384,8 @@ Partial Public Class CalCama
                         MsgBox("The coarse length value should be greater than 0!")
                     End If
                 ElseIf CDbl(tbToscoComp.Text) > 99 Then
+                    CalcComp = False
+                    bCalcular.Visible = False
                     tbToscoComp.BackColor = Color.Silver
                     tbToscoComp.Focus()
                     tbToscoComp.Text = ""
@@ -456,6 +463,8 @@ Partial Public Class CalCama
                 ' Same range as the length: above 0 up to 99 inclusive. A rejected width is
                 ' emptied and focus returns.
                 If CDbl(tbToscoLarg.Text) <= 0 Then
+                    CalcLarg = False
+                    bCalcular.Visible = False
                     tbToscoLarg.BackColor = Color.Silver
                     tbToscoLarg.Focus()
                     tbToscoLarg.Text = ""
@@ -465,6 +474,8 @@ Partial Public Class CalCama
                         MsgBox("The crude width value should be greater than 0!")
                     End If
                 ElseIf CDbl(tbToscoLarg.Text) > 99 Then
+                    CalcLarg = False
+                    bCalcular.Visible = False
                     tbToscoLarg.BackColor = Color.Silver
                     tbToscoLarg.Focus()
                     tbToscoLarg.Text = ""
