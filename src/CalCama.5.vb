@@ -15,7 +15,7 @@ Partial Public Class CalCama
 
             ' Only values below 1 are rejected. The text is read as a Double, so 0.5 fails and 1.5
             ' passes.
-            If CDbl(tbNumRenovAuto.Text) < 1 Then
+            If Not IsNumeric(tbNumRenovAuto.Text) OrElse CDbl(tbNumRenovAuto.Text) < 1 Then
                 tbNumRenovAuto.BackColor = Color.Silver
                 tbNumRenovAuto.Focus()
 
@@ -55,7 +55,7 @@ Partial Public Class CalCama
     Private Sub tbTempFuncComp_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTempFuncComp.Leave
         If tbTempFuncComp.Text <> "" Then
 
-            If CDbl(tbTempFuncComp.Text) < 0 Or CDbl(tbTempFuncComp.Text) > 24 Then
+            If Not IsNumeric(tbTempFuncComp.Text) OrElse (CDbl(tbTempFuncComp.Text) < 0 Or CDbl(tbTempFuncComp.Text) > 24) Then
                 tbTempFuncComp.BackColor = Color.Silver
                 tbTempFuncComp.Focus()
 
@@ -94,7 +94,7 @@ Partial Public Class CalCama
     Private Sub tbFuncMotores_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbFuncMotores.Leave
         If tbFuncMotores.Text <> "" Then
 
-            If CDbl(tbFuncMotores.Text) < 0 Or CDbl(tbFuncMotores.Text) > 24 Then
+            If Not IsNumeric(tbFuncMotores.Text) OrElse (CDbl(tbFuncMotores.Text) < 0 Or CDbl(tbFuncMotores.Text) > 24) Then
                 tbFuncMotores.BackColor = Color.Silver
                 tbFuncMotores.Focus()
 
@@ -153,7 +153,7 @@ Partial Public Class CalCama
     Private Sub tbDescongelacaoDiaria_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDescongelacaoDiaria.Leave
         If tbDescongelacaoDiaria.Text <> "" Then
             ' Accepted range is 0 through 24 hours inclusive.
-            If CDbl(tbDescongelacaoDiaria.Text) < 0 Or CDbl(tbDescongelacaoDiaria.Text) > 24 Then
+            If Not IsNumeric(tbDescongelacaoDiaria.Text) OrElse (CDbl(tbDescongelacaoDiaria.Text) < 0 Or CDbl(tbDescongelacaoDiaria.Text) > 24) Then
                 tbDescongelacaoDiaria.BackColor = Color.Silver
                 tbDescongelacaoDiaria.Focus()
 
@@ -164,18 +164,20 @@ Partial Public Class CalCama
                 End If
 
             Else
-                ' Unlike the motor handler, this comparison runs without first checking that
-                ' tbFuncMotores holds text.
-                If Convert.ToDecimal(tbDescongelacaoDiaria.Text) > Convert.ToDecimal(tbFuncMotores.Text) Then
-                    If Convert.ToDecimal(tbDescongelacaoDiaria.Text) - Convert.ToDecimal(tbFuncMotores.Text) <> 0 Then
+                ' Like the motor handler, this comparison runs only when tbFuncMotores holds
+                ' text.
+                If tbFuncMotores.Text <> "" Then
+                    If Convert.ToDecimal(tbDescongelacaoDiaria.Text) > Convert.ToDecimal(tbFuncMotores.Text) Then
+                        If Convert.ToDecimal(tbDescongelacaoDiaria.Text) - Convert.ToDecimal(tbFuncMotores.Text) <> 0 Then
+                            tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)
+                        End If
+                    ElseIf Convert.ToDecimal(tbDescongelacaoDiaria.Text) < Convert.ToDecimal(tbFuncMotores.Text) Then
+                        If Convert.ToDecimal(tbFuncMotores.Text) - Convert.ToDecimal(tbDescongelacaoDiaria.Text) <> 0 Then
+                            tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)
+                        End If
+                    Else
                         tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)
                     End If
-                ElseIf Convert.ToDecimal(tbDescongelacaoDiaria.Text) < Convert.ToDecimal(tbFuncMotores.Text) Then
-                    If Convert.ToDecimal(tbFuncMotores.Text) - Convert.ToDecimal(tbDescongelacaoDiaria.Text) <> 0 Then
-                        tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)
-                    End If
-                Else
-                    tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)
                 End If
 
                 ' Motor hours are already rewritten here, so the rerun uses the pair that sums to
@@ -205,7 +207,7 @@ Partial Public Class CalCama
     Private Sub tbMargemSeguranca_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbMargemSeguranca.Leave
         If tbMargemSeguranca.Text <> "" Then
 
-            If CDbl(tbMargemSeguranca.Text) < 0 Or CDbl(tbMargemSeguranca.Text) > 100 Then
+            If Not IsNumeric(tbMargemSeguranca.Text) OrElse (CDbl(tbMargemSeguranca.Text) < 0 Or CDbl(tbMargemSeguranca.Text) > 100) Then
                 tbMargemSeguranca.BackColor = Color.Silver
                 tbMargemSeguranca.Focus()
 
@@ -243,7 +245,7 @@ Partial Public Class CalCama
     Private Sub tbQuantEvaporador_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbQuantEvaporador.Leave
         If tbQuantEvaporador.Text <> "" Then
 
-            If CDbl(tbQuantEvaporador.Text) < 1 Then
+            If Not IsNumeric(tbQuantEvaporador.Text) OrElse CDbl(tbQuantEvaporador.Text) < 1 Then
                 tbQuantEvaporador.BackColor = Color.Silver
                 tbQuantEvaporador.Focus()
 
