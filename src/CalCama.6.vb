@@ -130,7 +130,7 @@ Partial Public Class CalCama
                 If MenuInicial.projecto = "AR" Or MenuInicial.projecto = "CR" Then
                     ' AR and CR projects need a non-zero quantity per cycle before any load is
                     ' computed. Without it the method exits before the grid check.
-                    If validar.valida_numeric(tbQCAC.Text) = True And tbQCAC.Text <> 0 Then
+                    If validar.valida_numeric(tbQCAC.Text) = True AndAlso tbQCAC.Text <> 0 Then
 
                         ' Every load component is divided by 0.86 and rounded to two decimals,
                         ' e.g. 860 becomes 1000.
@@ -204,7 +204,7 @@ Partial Public Class CalCama
                     verificacao2 = False
 
                     If tbEntDiariaStandard10.Text <> "" Then
-                        If validar.valida_numeric(tbQCAC.Text) = True And tbQCAC.Text <> 0 Then
+                        If validar.valida_numeric(tbQCAC.Text) = True AndAlso tbQCAC.Text <> 0 Then
                             verificacao2 = True
                         Else
                             If language = "PT" Then
