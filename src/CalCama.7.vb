@@ -50,20 +50,20 @@ Partial Public Class CalCama
             ' before it corrects a dimension, so 80 gives 0.16.
             If Esp = False Then
                 ' Caso medições interiores, espessura igual para todos
-                PerdasTecto = (CDbl(Me.tbToscoLarg.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ktecto() * (TTEC() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasChao = (CDbl(Me.tbToscoLarg.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * kto() * (TCHAO() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasNorte = (CDbl(Me.tbToscoLarg.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * kn() * (TLN() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasSul = (CDbl(Me.tbToscoLarg.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ks() * (TLS() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasEste = (CDbl(Me.tbToscoComp.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ke() * (TLE() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasOeste = (CDbl(Me.tbToscoComp.Text) - (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ko() * (TLO() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasTecto = (CDbl(Me.tbToscoLarg.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ktecto() * (TTEC() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasChao = (CDbl(Me.tbToscoLarg.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * kto() * (TCHAO() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasNorte = (CDbl(Me.tbToscoLarg.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * kn() * (TLN() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasSul = (CDbl(Me.tbToscoLarg.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ks() * (TLS() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasEste = (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ke() * (TLE() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasOeste = (CDbl(Me.tbToscoComp.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (Convert.ToDouble(Me.tbEspessura.Text) * 2 / 1000)) * ko() * (TLO() - CDbl(Me.tbInterior.Text)) * 24
             Else
                 ' Caso medições interiores, espessura diferente para todos
-                PerdasTecto = (CDbl(Me.tbToscoLarg.Text) - (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * ktecto() * (TTEC() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasChao = (CDbl(Me.tbToscoLarg.Text) - (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * kto() * (TCHAO() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasNorte = (CDbl(Me.tbToscoLarg.Text) - (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * kn() * (TLN() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasSul = (CDbl(Me.tbToscoLarg.Text) - (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ks() * (TLS() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasEste = (CDbl(Me.tbToscoComp.Text) - (EspNorte + EspSul) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ke() * (TLE() - CDbl(Me.tbInterior.Text)) * 24
-                PerdasOeste = (CDbl(Me.tbToscoComp.Text) - (EspNorte + EspSul) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ko() * (TLO() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasTecto = (CDbl(Me.tbToscoLarg.Text) + (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * ktecto() * (TTEC() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasChao = (CDbl(Me.tbToscoLarg.Text) + (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * kto() * (TCHAO() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasNorte = (CDbl(Me.tbToscoLarg.Text) + (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * kn() * (TLN() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasSul = (CDbl(Me.tbToscoLarg.Text) + (EspOeste + EspEste) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ks() * (TLS() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasEste = (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ke() * (TLE() - CDbl(Me.tbInterior.Text)) * 24
+                PerdasOeste = (CDbl(Me.tbToscoComp.Text) + (EspNorte + EspSul) / 1000) * (CDbl(Me.tbToscoAlt.Text) + (EspTecto + EspChao) / 1000) * ko() * (TLO() - CDbl(Me.tbInterior.Text)) * 24
             End If
         End If
 

@@ -4,9 +4,9 @@
 ''' form's defaults: inside 0 °C, outside 35 °C, polyurethane 80 mm (k = 16 / 80 = 0.2), insulated
 ''' floor at 35 - 5 = 30 °C, load density 250 kg/m3 (daily intake 168 m3 x 250 x 10 % = 4200 kg),
 ''' cow (specific heat 0.74), product in at 15 °C. Each load is kcal/day / 0.86.
-''' Insulation (calc_PerdasIsolamento, one thickness e = 0.08 m): ceiling and floor (6 - 2e)(8 + 2e) = 47.6544 m2,
-''' north and south (6 - 2e)(3.5 + 2e) = 21.3744 m2, east and west (8 - 2e)(3.5 + 2e) = 28.6944 m2; so
-''' tb1 = 24 x 0.2 x (47.6544 x (35 + 30) + 2 x 21.3744 x 35 + 2 x 28.6944 x 35) / 0.86 = 36850.34.
+''' Insulation (calc_PerdasIsolamento, one thickness e = 0.08 m): ceiling and floor (6 + 2e)(8 + 2e) = 50.2656 m2,
+''' north and south (6 + 2e)(3.5 + 2e) = 22.5456 m2, east and west (8 + 2e)(3.5 + 2e) = 29.8656 m2; so
+''' tb1 = 24 x 0.2 x (50.2656 x (35 + 30) + 2 x 22.5456 x 35 + 2 x 29.8656 x 35) / 0.86 = 38712.83.
 ''' </summary>
 Public Class CalCamaDialogTests
 
@@ -62,8 +62,8 @@ Public Class CalCamaDialogTests
                              Function() c.tb1)
         Assert.Equal({"Valor Inválido!"}, UI.Messages)
         Assert.Equal("", refused)
-        ' North 10 °C warmer: 36850.34 + 21.3744 x 0.2 x 10 x 24 / 0.86 = 38043.33
-        Assert.Equal(38043.33, tb1)
+        ' North 10 °C warmer: 38712.83 + 22.5456 x 0.2 x 10 x 24 / 0.86 = 39971.19
+        Assert.Equal(39971.19, tb1)
     End Sub
 
     ''' <summary>
@@ -86,9 +86,9 @@ Public Class CalCamaDialogTests
                                  d.Button4inu.PerformClick()
                              End Sub,
                              Function() c.tb1)
-        ' 24 x (47.6544 x (0.2 x 35 + 1.42 x 17) + 21.3744 x (1.42 + 0.35) x 35 + 2 x 28.6944 x 0.2 x 35) / 0.86 = 89576.48
+        ' 24 x (50.2656 x (0.2 x 35 + 1.42 x 17) + 22.5456 x (1.42 + 0.35) x 35 + 2 x 29.8656 x 0.2 x 35) / 0.86 = 94328.07
         Assert.Equal("No Insulation", floor)
-        Assert.Equal(89576.48, tb1)
+        Assert.Equal(94328.07, tb1)
         Assert.Equal(0, UI.Run(Function() c.cbTipoConstrucao.SelectedIndex))
         Assert.Equal({"Insulation thickness will be changed to 0!"}, UI.Messages)
 
@@ -120,9 +120,9 @@ Public Class CalCamaDialogTests
                              Function() c.tb1)
         Assert.Equal("Espessura de isolamento deve ser superior a 10mm!", UI.Messages(0))
         Assert.Equal("10", refused)
-        ' North 100 mm (k 0.16): ceiling and floor (6 - 0.16)(8 + 0.18) = 47.7712, east and west (8 - 0.18) x 3.66 = 28.6212;
-        ' 24 x (47.7712 x 0.2 x 65 + 21.3744 x (0.16 + 0.2) x 35 + 2 x 28.6212 x 0.2 x 35) / 0.86 = 36029.02
-        Assert.Equal(36029.02, tb1)
+        ' North 100 mm (k 0.16): ceiling and floor (6 + 0.16)(8 + 0.18) = 50.3888, east and west (8 + 0.18) x 3.66 = 29.9388;
+        ' 24 x (50.3888 x 0.2 x 65 + 22.5456 x (0.16 + 0.2) x 35 + 2 x 29.9388 x 0.2 x 35) / 0.86 = 37905.27
+        Assert.Equal(37905.27, tb1)
     End Sub
 
     <Fact>
