@@ -202,7 +202,7 @@ Partial Public Class CalCama
         ElseIf MenuInicial.projecto = "CCEP" Then
             ' For CCEP, 0 - (-15) = 15 degrees of sensible cooling is added to the latent heat for
             ' the frozen quantity.
-            rtn_prd = ENTDIAPRO() * Convert.ToDouble(cbC2.Text) * (Convert.ToDouble(tbMaxEntProd.Text) - Convert.ToDouble(tbMedProdFimCiclo.Text)) + Convert.ToDouble(tbQPCONG.Text) * (Convert.ToDouble(cbC3.Text) + Convert.ToDouble(cbC1.Text) * (0 - (-15)))
+            rtn_prd = ENTDIAPRO() * Convert.ToDouble(cbC2.Text) * (Convert.ToDouble(tbMaxEntProd.Text) - Convert.ToDouble(tbMedProdFimCiclo.Text)) + Convert.ToDouble(tbQPCONG.Text) * (Convert.ToDouble(cbC3.Text) + Convert.ToDouble(cbC2.Text) * (0 - (-15)))
 
         ElseIf MenuInicial.projecto = "AR" Then
             'calor_por_dia_arrefecimento = quantidade/ciclo * 24/dias_ciclo * (100 - pe/pt_por_cent)/100 * fac_car * cal_esp_acima_cong * temp_armaz_sup - temp_med_final)
@@ -322,8 +322,8 @@ Partial Public Class CalCama
 
         ElseIf MenuInicial.projecto = "AR" Or MenuInicial.projecto = "CR" Then
             ' For AR and CR the result is quantity times 24 / days of cycle times packaging share
-            ' times load factor, with no temperature term.
-            rtn_prd = CDbl(tbQCAC.Text) * (24 / CDbl(tbDCICLO.Text)) * (tbPESPTP / 100) * CDbl(tbFACCAR.Text)
+            ' times load factor, times packaging specific heat and temperature difference.
+            rtn_prd = CDbl(tbQCAC.Text) * (24 / CDbl(tbDCICLO.Text)) * (tbPESPTP / 100) * CDbl(tbFACCAR.Text) * tbCPEMB * (CDbl(tbMaxEntProd.Text) - CDbl(tbMedProdFimCiclo.Text))
         Else
             MsgBox("Erro!")
         End If
