@@ -35,9 +35,9 @@ Partial Public Class CalCama
         MyConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & PrmPathExcelFile & ";Jet OLEDB:Database Password=YOUR_DATABASE_PASSWORD;")
 
         ' Picks the capacity column that is both selected and required to be non-null. It is QSm
-        ' for DTm, or for DT1 with "NH3 (Bombado)", and QS1 otherwise. The name is spliced into
+        ' for DTm, or for DT1 with "NH3 (Bombado)" or "NH3 (Pump)", and QS1 otherwise. The name is spliced into
         ' the SQL, so it must be a real column of the chosen table.
-        If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And cbGas.Text = "NH3 (Bombado)") Then
+        If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And (cbGas.Text = "NH3 (Bombado)" Or cbGas.Text = "NH3 (Pump)")) Then
             DT1_W = "QSm"
         Else
             DT1_W = "QS1"
@@ -116,10 +116,10 @@ Partial Public Class CalCama
         lbGamas2.Items.Clear()
         Try
 
-            ' With Count rows, the loop visits indexes 1 to Count - 2. For example, 10 rows gives
-            ' rows 1 to 8. With fewer than 3 rows it does nothing.
+            ' With Count rows, the loop visits indexes 0 to Count - 1. For example, 10 rows gives
+            ' rows 0 to 9. With no rows it does nothing.
             ult_linha_corr = DtSet.Tables(0).Rows.Count - 1
-            For a = 1 To ult_linha_corr - 1
+            For a = 0 To ult_linha_corr
                 ' ToString of a DBNull correction gives "", so null corrections are skipped too.
                 ' Column 0 is Range in both queries.
                 If DtSet.Tables(0).Rows(a)("correction").ToString = "9" Or DtSet.Tables(0).Rows(a)("correction").ToString = "" Or DtSet.Tables(0).Rows(a)(0).ToString = "DUMMY" Then
@@ -647,6 +647,7 @@ Partial Public Class CalCama
                             ElseIf cbDescongelacao.Text = DtAux Then
                                 Traduzido_Serie2 = Traduzido_Serie2 & "/W"
                             End If
+                            ' Range (column 0) takes the tagged range, e.g. "ABC/G", as lbGamas2 lists it.
                             dgGrid1.Rows(a).Cells(0).Value = Traduzido_Serie2
                         Else
                             If Contador_modelo >= 2 Then

@@ -10,8 +10,8 @@
 --   Desc_pot = defrost heaters of one unit [kW] (NULL: no heaters);
 --   Correction 0..6 = column letter A..G of the factor tables; 9 = not offered for cold rooms
 --   (the COBRE range AMBIENTE, Correction 9, is what the Climas module selects).
---   Row 1 of each table (Correction NULL) and the last row (Correction 9) are DUMMY rows: the
---   selection loops skip the first and the last row of the result ordered by correction, range.
+--   Row 1 of each table (Correction NULL) and the last row (Correction 9) are DUMMY rows, which
+--   the selection loops pass over by their correction.
 -- CC1 / CCM (CCO2D1 / CCO2DM for CO2, columns A and B only): capacity factor by interior
 --   temperature [C] (one row per degree, -40..15) and DT [K] (column suffix 4..10); it scales the
 --   nominal QS1 (CC1, DT1) or QSm (CCM, DTm).
