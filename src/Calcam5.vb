@@ -139,6 +139,15 @@ Public Class Calcam5
       
     End Sub
 
+    Private Sub Calcam5_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim report As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
+        CrystalReportViewer1.ReportSource = Nothing
+        If report IsNot Nothing Then
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
+
     Private Sub imagem()
         Dim ds As DataSet
         Dim PF, desc1, gama, desc As String
@@ -190,6 +199,7 @@ Public Class Calcam5
         ' The whole file is read into memory in one call, and Convert.ToInt32 limits its length to
         ' Int32.MaxValue bytes.
         Dim image As Byte() = imageReader.ReadBytes(Convert.ToInt32(imageReader.BaseStream.Length()))
+        imageReader.Close()
 
         Return image
 

@@ -115,6 +115,9 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Public Sub Load(ByVal filename As String)
             _FileName = filename
         End Sub
+
+        Public Sub Close()
+        End Sub
     End Class
 
 End Namespace
@@ -149,6 +152,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
             End Get
             Set(ByVal value As Object)
                 m_source = value
+                If value Is Nothing Then Text = "" : Return
                 Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument = value
                 Dim lines As New List(Of String) From {"Report: " & IO.Path.GetFileName(report.FileName.Replace("\"c, "/"c))}
                 For Each field In report.DataDefinition.ParameterFields
