@@ -143,9 +143,17 @@ Partial Public Class Climas1
                     End If
                 End If
             Else
-                ' Reports only the first empty per-wall thickness. If all six are filled, no
-                ' message is shown.
-                If TxTespisonorte.Text = "" Then
+                ' With one thickness, its field is the one reported. Otherwise only the first
+                ' empty per-wall thickness is reported.
+                If BtNespisosim.Checked Then
+                    If Main.language = "PT" Then
+                        MsgBox("Falta a espessura!")
+                    Else
+                        MsgBox("Lack of thickness insulation!")
+                    End If
+                    TxTespiso.BackColor = Color.Silver
+                    TxTespiso.Focus()
+                ElseIf TxTespisonorte.Text = "" Then
                     If Main.language = "PT" Then
                         MsgBox("Falta a espessura norte!")
                     Else
