@@ -190,7 +190,7 @@ Partial Public Class Climas1
         If TxTtempint.Text <> "" Then
             ' The 4 to 16 range is checked before valida_num_neg, and both bounds are inclusive.
             ' For example, 4 and 16 pass, while 3.9 and 16.5 are rejected with a message.
-            If TxTtempint.Text >= 4 And TxTtempint.Text <= 16 Then
+            If IsNumeric(TxTtempint.Text) AndAlso (TxTtempint.Text >= 4 And TxTtempint.Text <= 16) Then
                 If validar.valida_num_neg(TxTtempint.Text) = False Then
                     TxTtempint.BackColor = Color.Silver
                     TxTtempint.Focus()
