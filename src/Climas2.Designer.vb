@@ -1248,7 +1248,7 @@ Partial Class Climas2
         Me.tbVolume.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
         Me.tbVolume.ForeColor = System.Drawing.Color.MidnightBlue
         Me.tbVolume.Location = New System.Drawing.Point(79, 40)
-        Me.tbVolume.MaxLength = 2
+        Me.tbVolume.MaxLength = 4
         Me.tbVolume.Name = "tbVolume"
         Me.tbVolume.Size = New System.Drawing.Size(37, 20)
         Me.tbVolume.TabIndex = 1
