@@ -112,17 +112,20 @@ Public Class ClimasAparelho
             ' The path is relative to the current working directory, not to AppPath. If no row
             ' matches the range, Rows(0) throws and the catch leaves the method with no image.
             imagemPaers = Image.FromFile(".\Img\" + tb.Tables(0).Rows(0).Item(0))
+            imagemPaers.Dispose()
         Catch ex As Exception
 
         End Try
 
     End Sub
     Private Function carregaImagem(ByVal fileName As String) As Byte()
-        Dim fs As FileStream = New FileStream(fileName, FileMode.Open, FileAccess.Read)
-        Dim Reader As BinaryReader = New BinaryReader(fs)
+        Using fs As FileStream = New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            Using Reader As BinaryReader = New BinaryReader(fs)
 
-        ' Tamanho da imagem em bytes  
-        carregaImagem = Reader.ReadBytes(Convert.ToInt32(Reader.BaseStream.Length))
+                ' Tamanho da imagem em bytes  
+                carregaImagem = Reader.ReadBytes(Convert.ToInt32(Reader.BaseStream.Length))
+            End Using
+        End Using
     End Function
     Public Function ve_gama() As String
         ' The first row whose second cell equals the chosen evaporator wins; its first cell holds
