@@ -13,6 +13,7 @@ Public Class Embalagem
     End Sub
 
     Private Sub Embalagem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         'BEGIN LABEL CHANGE
         Dim i, size1 As Integer
         ' Relabel controls from the Main.DS_Main rows whose Label value matches a control name,
@@ -104,16 +105,16 @@ Public Class Embalagem
         ' tbUsar carries the result: 1 means use the packaging and 0 means skip it. The texts are
         ' compared to 0 numerically. Specific heat is checked before percentage, so each click
         ' shows at most one message.
-        If tbPESPTP.Text <> 0 And tbCPEMB.Text <> 0 Then
+        If ValorNumerico(tbPESPTP.Text) <> 0 And ValorNumerico(tbCPEMB.Text) <> 0 Then
             tbUsar.Text = 1
             Me.Close()
         Else
-            If tbCPEMB.Text = 0 Then
+            If ValorNumerico(tbCPEMB.Text) = 0 Then
                 MsgBox("O calor específico deve ser superior a 0!", MsgBoxStyle.Information)
                 tbCPEMB.Text = ""
                 tbCPEMB.Focus()
             Else
-                If tbPESPTP.Text = 0 Then
+                If ValorNumerico(tbPESPTP.Text) = 0 Then
                     MsgBox("A percentagem da embalagem no peso total do produto deve ser superior a 0!", MsgBoxStyle.Information)
                     tbPESPTP.Text = ""
                     tbPESPTP.Focus()
@@ -126,6 +127,12 @@ Public Class Embalagem
         tbUsar.Text = 0
         Me.Close()
     End Sub
+
+    Private Function ValorNumerico(ByVal texto As String) As Double
+        Dim valor As Double
+        Double.TryParse(texto, valor)
+        Return valor
+    End Function
 
     Private Sub tbPESPTP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbPESPTP.KeyPress
         If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack Then
@@ -143,7 +150,7 @@ Public Class Embalagem
     Private Sub tbCPEMB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbCPEMB.Leave
         If tbCPEMB.Text <> "" Then
             ' Anything below 0.1, including 0, is refused.
-            If tbCPEMB.Text < 0.1 Then
+            If ValorNumerico(tbCPEMB.Text) < 0.1 Then
                 tbCPEMB.BackColor = Color.Silver
                 tbCPEMB.Focus()
                 MsgBox("O valor do Calor Específico deve ser maior que 0!")
