@@ -51,7 +51,7 @@ Public Class Embalagem_outra
         If tbCPEMB.Text <> "" Then
             ' Anything below 0.1, including the default "0", is refused and focus is returned to
             ' the box.
-            If CDbl(tbCPEMB.Text) < 0.1 Then
+            If Not IsNumeric(tbCPEMB.Text) OrElse CDbl(tbCPEMB.Text) < 0.1 Then
                 tbCPEMB.BackColor = Color.Silver
                 tbCPEMB.Focus()
                 MsgBox("O valor do Calor Específico deve ser maior que 0!")
