@@ -227,7 +227,7 @@ Public Class Esp_NaoUniforme
     Private Sub tbEspNorte_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspNorte.Leave
         ' Zero means uninsulated and is left alone. Any value from 1 to 9 is raised to the
         ' minimum, e.g. 5 becomes 10 after the warning.
-        If tbEspNorte.Text <> 0 Then
+        If Val(tbEspNorte.Text) <> 0 Then
             If tbEspNorte.Text < 10 Then
                 MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
                 tbEspNorte.Text = 10
@@ -236,7 +236,7 @@ Public Class Esp_NaoUniforme
     End Sub
 
     Private Sub tbEspSul_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspSul.Leave
-        If tbEspSul.Text <> 0 Then
+        If Val(tbEspSul.Text) <> 0 Then
             If tbEspSul.Text < 10 Then
                 MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
                 tbEspSul.Text = 10
@@ -245,7 +245,7 @@ Public Class Esp_NaoUniforme
     End Sub
 
     Private Sub tbEspOeste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspOeste.Leave
-        If tbEspOeste.Text <> 0 Then
+        If Val(tbEspOeste.Text) <> 0 Then
             If tbEspOeste.Text < 10 Then
                 MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
                 tbEspOeste.Text = 10
@@ -254,7 +254,7 @@ Public Class Esp_NaoUniforme
     End Sub
 
     Private Sub tbEspEste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspEste.Leave
-        If tbEspEste.Text <> 0 Then
+        If Val(tbEspEste.Text) <> 0 Then
             If tbEspEste.Text < 10 Then
                 MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
                 tbEspEste.Text = 10
@@ -263,7 +263,7 @@ Public Class Esp_NaoUniforme
     End Sub
 
     Private Sub tbEspTecto_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspTecto.Leave
-        If tbEspTecto.Text <> 0 Then
+        If Val(tbEspTecto.Text) <> 0 Then
             If tbEspTecto.Text < 10 Then
                 MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
                 tbEspTecto.Text = 10
@@ -272,10 +272,10 @@ Public Class Esp_NaoUniforme
     End Sub
 
     Private Sub tbEspChao_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspChao.Leave
-        ' Unlike the other faces, zero is not exempt here. Leaving the floor box at 0 turns it
-        ' into 10. A disabled box cannot take focus, so this only runs for non-heated
+        ' Like the other faces, zero is exempt here. Leaving the floor box at 0 keeps it
+        ' at 0. A disabled box cannot take focus, so this only runs for non-heated
         ' construction.
-        If tbEspChao.Text < 10 Then
+        If Val(tbEspChao.Text) <> 0 AndAlso tbEspChao.Text < 10 Then
             MsgBox("Espessura de isolamento deve ser superior a 10mm!", vbExclamation)
             tbEspChao.Text = 10
         End If
