@@ -186,24 +186,24 @@ Public Class Isol_NaoUniforme
             End If
 
 
-            ' When thicknesses are set, every surface with a nonzero thickness is reset to the
-            ' first listed material, replacing the earlier choice restored from CalCama.
-            If Not CalCama.EspChao = 0 Then
+            ' When thicknesses are set, every surface with a nonzero thickness and no earlier
+            ' choice restored from CalCama is set to the first listed material.
+            If Not CalCama.EspChao = 0 AndAlso cbIsolChao.SelectedIndex = -1 Then
                 cbIsolChao.SelectedIndex = 0
             End If
-            If Not CalCama.EspTecto = 0 Then
+            If Not CalCama.EspTecto = 0 AndAlso cbIsolTecto.SelectedIndex = -1 Then
                 cbIsolTecto.SelectedIndex = 0
             End If
-            If Not CalCama.EspNorte = 0 Then
+            If Not CalCama.EspNorte = 0 AndAlso cbIsolNorte.SelectedIndex = -1 Then
                 cbIsolNorte.SelectedIndex = 0
             End If
-            If Not CalCama.EspSul = 0 Then
+            If Not CalCama.EspSul = 0 AndAlso cbIsolSul.SelectedIndex = -1 Then
                 cbIsolSul.SelectedIndex = 0
             End If
-            If Not CalCama.EspOeste = 0 Then
+            If Not CalCama.EspOeste = 0 AndAlso cbIsolOeste.SelectedIndex = -1 Then
                 cbIsolOeste.SelectedIndex = 0
             End If
-            If Not CalCama.EspEste = 0 Then
+            If Not CalCama.EspEste = 0 AndAlso cbIsolEste.SelectedIndex = -1 Then
                 cbIsolEste.SelectedIndex = 0
             End If
 
