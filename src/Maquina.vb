@@ -19,13 +19,13 @@ Public Class Maquina
     Private Sub CheckBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4m.Click
 
         ' Each Text is converted to a number when compared, so the machine is accepted only when
-        ' both power and hours are nonzero.
-        If (tbNHUED.Text <> 0 And tbPOTEMP.Text <> 0) = True Then
+        ' power is nonzero and hours are within the accepted range.
+        If (ToNumber(tbPOTEMP.Text) <> 0 And ToNumber(tbNHUED.Text) >= 1 And ToNumber(tbNHUED.Text) <= 24) = True Then
             ' tbUsar holds 1 when the machine is used and 0 when Button1m is pressed.
             tbUsar.Text = 1
             Me.Close()
         Else
-            If tbPOTEMP.Text = "0" Then
+            If ToNumber(tbPOTEMP.Text) = 0 Then
                 tbPOTEMP.BackColor = Color.Silver
                 tbPOTEMP.Focus()
                 MsgBox("O valor de potência deve ser superior a 0!")
@@ -33,7 +33,7 @@ Public Class Maquina
                 tbPOTEMP.BackColor = Color.GhostWhite
             End If
             ' Accepted hours run from 1 to 24 inclusive.
-            If tbNHUED.Text < 1 Or tbNHUED.Text > 24 Then
+            If ToNumber(tbNHUED.Text) < 1 Or ToNumber(tbNHUED.Text) > 24 Then
                 tbNHUED.BackColor = Color.Silver
                 tbNHUED.Focus()
                 MsgBox("A utilização diária deve ser superior a 0h e menor que 24h!")
@@ -43,6 +43,14 @@ Public Class Maquina
         End If
 
     End Sub
+
+    Private Function ToNumber(ByVal valor As String) As Double
+        Dim resultado As Double
+        If Double.TryParse(valor, resultado) Then
+            Return resultado
+        End If
+        Return 0
+    End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1m.Click
         tbUsar.Text = 0
@@ -70,6 +78,7 @@ Public Class Maquina
 
         ' Each row of the first table maps a control name in the Label column to its text in the
         ' column named by Main.language; a control with no row keeps its designer text.
+        Me.KeyPreview = True
         Dim count As Integer
         'idioma
         For count = 0 To Main.DS_Main.Tables.Item(0).Rows.Count - 1
