@@ -15,6 +15,7 @@ Public Class Nova_DensCarga
     End Sub
 
     Private Sub Nova_DensCarga_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         ''******************************************************************language
         Dim row_aux As Integer
         ' This is the same caption lookup as in Nova_CapacArmazenagem. Controls with no matching
