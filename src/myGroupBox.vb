@@ -33,9 +33,13 @@ Public Class myGroupBox
         textRect.Width = tSize.Width
         textRect.Height = tSize.Height
         ' Fills the caption area with BackColor so the border line does not show through the text.
-        e.Graphics.FillRectangle(New System.Drawing.SolidBrush(Me.BackColor), textRect)
+        Using backBrush As New System.Drawing.SolidBrush(Me.BackColor)
+            e.Graphics.FillRectangle(backBrush, textRect)
+        End Using
 
-        e.Graphics.DrawString(Me.Text, Me.Font, New System.Drawing.SolidBrush(Me.ForeColor), textRect)
+        Using foreBrush As New System.Drawing.SolidBrush(Me.ForeColor)
+            e.Graphics.DrawString(Me.Text, Me.Font, foreBrush, textRect)
+        End Using
 
     End Sub
 End Class
