@@ -104,7 +104,7 @@ Partial Public Class Climas1
 
         ' A thickness of zero is accepted silently and triggers no recalculation. Any other value
         ' below 10, negatives included, is replaced by 10 after the message.
-        If (CDbl(TxTespisonorte.Text) <> 0) Then
+        If (Val(TxTespisonorte.Text) <> 0) Then
 
             If (CDbl(TxTespisonorte.Text) < 10) Then
 
@@ -135,7 +135,7 @@ Partial Public Class Climas1
 
     Private Sub TxTespisosul_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxTespisosul.Leave
 
-        If (CDbl(TxTespisosul.Text) <> 0) Then
+        If (Val(TxTespisosul.Text) <> 0) Then
 
             If (CDbl(TxTespisosul.Text) < 10) Then
 
@@ -163,7 +163,7 @@ Partial Public Class Climas1
 
     Private Sub TxTespisooeste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxTespisooeste.Leave
 
-        If (CDbl(TxTespisooeste.Text) <> 0) Then
+        If (Val(TxTespisooeste.Text) <> 0) Then
 
             If (CDbl(TxTespisooeste.Text) < 10) Then
 
@@ -191,7 +191,7 @@ Partial Public Class Climas1
 
     Private Sub TxTespisoeste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxTespisoeste.Leave
 
-        If (CDbl(TxTespisoeste.Text) <> 0) Then
+        If (Val(TxTespisoeste.Text) <> 0) Then
 
             If (CDbl(TxTespisoeste.Text) < 10) Then
 
@@ -219,7 +219,7 @@ Partial Public Class Climas1
 
     Private Sub TxTespisotecto_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxTespisotecto.Leave
 
-        If (CDbl(TxTespisotecto.Text) <> 0) Then
+        If (Val(TxTespisotecto.Text) <> 0) Then
 
             If (CDbl(TxTespisotecto.Text) < 10) Then
 
@@ -247,7 +247,7 @@ Partial Public Class Climas1
 
     Private Sub TxTespisochao_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxTespisochao.Leave
 
-        If (CDbl(TxTespisochao.Text) <> 0) Then
+        If (Val(TxTespisochao.Text) <> 0) Then
 
             If (CDbl(TxTespisochao.Text) < 10) Then
 
