@@ -214,7 +214,7 @@ Partial Public Class CalCama
         If tbMargemCalculo.Text <> "" Then
             ' The margin must lie between 0 and 100 inclusive. On an out-of-range or empty value,
             ' focus is kept on the box and no recalculation runs.
-            If CDbl(tbMargemCalculo.Text) < 0 Or CDbl(tbMargemCalculo.Text) > 100 Then
+            If Not IsNumeric(tbMargemCalculo.Text) OrElse (CDbl(tbMargemCalculo.Text) < 0 Or CDbl(tbMargemCalculo.Text) > 100) Then
                 tbMargemCalculo.BackColor = Color.Silver
                 tbMargemCalculo.Focus()
                 If Main.language = "PT" Then

@@ -345,7 +345,7 @@ Partial Public Class CalCama
     Private Sub tbTEPP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTEPP.Leave
         If tbTEPP.Text <> "" Then
             ' Time per person must be above 0 and at most 24 hours, so 24 itself is allowed.
-            If CDbl(tbTEPP.Text) <= 0 Or CDbl(tbTEPP.Text) > 24 Then
+            If Not IsNumeric(tbTEPP.Text) OrElse (CDbl(tbTEPP.Text) <= 0 Or CDbl(tbTEPP.Text) > 24) Then
                 tbTEPP.BackColor = Color.Silver
                 tbTEPP.Focus()
                 If language = "PT" Then
@@ -375,7 +375,7 @@ Partial Public Class CalCama
         If tbPOTIL.Text <> "" Then
             ' Lighting power must be between 10.8 and 16.2 W/m2 inclusive. Out-of-range values are
             ' cleared and no recalculation happens.
-            If CDbl(tbPOTIL.Text) < 10.8 Or CDbl(tbPOTIL.Text) > 16.2 Then
+            If Not IsNumeric(tbPOTIL.Text) OrElse (CDbl(tbPOTIL.Text) < 10.8 Or CDbl(tbPOTIL.Text) > 16.2) Then
                 If language = "PT" Then
                     MsgBox("Valor deve estar compreendido entre 10.8 e 16.2 W/m2")
                 Else
@@ -406,7 +406,7 @@ Partial Public Class CalCama
         If tbQCAC.Text <> "" Then
             ' The minimum accepted quantity is 1, so a fraction such as 0.5 is refused. The
             ' refused value stays in the box with focus returned.
-            If CDbl(tbQCAC.Text) < 1 Then
+            If Not IsNumeric(tbQCAC.Text) OrElse CDbl(tbQCAC.Text) < 1 Then
                 tbQCAC.BackColor = Color.Silver
                 tbQCAC.Focus()
                 If language = "PT" Then
@@ -435,7 +435,7 @@ Partial Public Class CalCama
     Private Sub tbDCICLO_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDCICLO.Leave
         If tbDCICLO.Text <> "" Then
             ' Cycle durations below 1 are refused, so 0.5 fails just like 0.
-            If CDbl(tbDCICLO.Text) < 1 Then
+            If Not IsNumeric(tbDCICLO.Text) OrElse CDbl(tbDCICLO.Text) < 1 Then
                 tbDCICLO.BackColor = Color.Silver
                 tbDCICLO.Focus()
                 If language = "PT" Then
@@ -465,7 +465,7 @@ Partial Public Class CalCama
         If tbQPCONG.Text <> "" Then
             ' The quantity to freeze follows the same lower bound of 1 as the other quantity
             ' fields.
-            If CDbl(tbQPCONG.Text) < 1 Then
+            If Not IsNumeric(tbQPCONG.Text) OrElse CDbl(tbQPCONG.Text) < 1 Then
                 tbQPCONG.BackColor = Color.Silver
                 tbQPCONG.Focus()
                 If language = "PT" Then
