@@ -69,6 +69,7 @@ Public Class Embalagem_outra
 #Region "Alterar_Linguagem"
 
     Private Sub Embalagem_outra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         Dim i, rowsCount As Integer
         rowsCount = Main.DS_Main.Tables(0).Rows.Count
         For i = 0 To rowsCount - 1

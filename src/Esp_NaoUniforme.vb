@@ -1,6 +1,7 @@
 Public Class Esp_NaoUniforme
 
     Private Sub Esp_NaoUniforme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
 
         ' Each row of the translation table names a control in "Label" and holds its text in the
         ' column named by Main.language. Controls without a matching row keep their designer text.

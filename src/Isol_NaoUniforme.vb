@@ -19,6 +19,7 @@ Public Class Isol_NaoUniforme
 
 
     Private Sub Isol_NaoUniforme_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         Dim tot = DS_Main.Tables(0).Rows.Count()
 
         'Label do idioma----------------------------------------------------------------------

@@ -65,6 +65,7 @@ Public Class Nova_CapacArmazenagem
     End Sub
 
     Private Sub Nova_CapacArmazenagem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
 
         ''******************************************************************language
         Dim row_aux As Integer
