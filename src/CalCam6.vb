@@ -832,4 +832,13 @@ Public Class CalCam6
         ' parameter already applied.
         CrystalReportViewer1.ReportSource = crReportDocument
     End Sub
+
+    Private Sub CalCam6_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim report As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
+        CrystalReportViewer1.ReportSource = Nothing
+        If report IsNot Nothing Then
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
 End Class

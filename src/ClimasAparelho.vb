@@ -139,4 +139,13 @@ Public Class ClimasAparelho
         ' An empty string means no row matched the chosen evaporator.
         ve_gama = ""
     End Function
+
+    Private Sub ClimasAparelho_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim report As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
+        CrystalReportViewer1.ReportSource = Nothing
+        If report IsNot Nothing Then
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
 End Class
