@@ -180,6 +180,7 @@ Public Class Calcam5
             da.Fill(ds)
             Arranque.MyConnection.Close()
             Dim image As System.Drawing.Image = System.Drawing.Image.FromFile(".\Img\" & ds.Tables(0).Rows(0)(0))
+            image.Dispose()
 
         Catch ex As Exception
 
