@@ -85,7 +85,7 @@ Partial Public Class CalCam4
                             sqll = "select F" & CalCama.cbDTm.Text.ToString & " from " & tabela & " where temperatura = ?"
                         ElseIf CDbl(CalCama.dgGrid1.Rows(i).Cells(correcao).Value.ToString) = 6 Then
                             sqll = "select G" & CalCama.cbDTm.Text.ToString & " from " & tabela & " where temperatura = ?"
-                        ElseIf CalCama.cbSeleccao.Text = "DTm" Or CalCama.cbSeleccao.Text = "DT1" And CalCama.cbGas.Text = "NH3 (Bombado)" Then
+                        ElseIf CalCama.cbSeleccao.Text = "DTm" Or CalCama.cbSeleccao.Text = "DT1" And (CalCama.cbGas.Text = "NH3 (Bombado)" Or CalCama.cbGas.Text = "NH3 (Pump)") Then
                             MsgBox("Gama DTm não existe!")
                         Else
                             MsgBox("Gama DT1 não existe!")

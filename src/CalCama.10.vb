@@ -199,7 +199,7 @@ Partial Public Class CalCama
 
                     ' An unknown code leaves the query empty. Fill then throws, the catch shows
                     ' its message and the function returns 0.
-                    If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And cbGas.Text = "NH3 (Bombado)") Then
+                    If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And (cbGas.Text = "NH3 (Bombado)" Or cbGas.Text = "NH3 (Pump)")) Then
 
                         MsgBox("Gama DTm não existe!")
 
@@ -266,7 +266,7 @@ Partial Public Class CalCama
 
             ' Pumped NH3 uses the DTm sheet even when DT1 is selected. Items are appended, so
             ' cbDTm must be cleared beforehand or values repeat.
-            If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And cbGas.Text = "NH3 (Bombado)") Then
+            If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And (cbGas.Text = "NH3 (Bombado)" Or cbGas.Text = "NH3 (Pump)")) Then
                 If DtSet.Tables(0).Rows(a).Item("correction").ToString = "0" Then
                     ' Columns 4 to 10 are tried one query each, and a column that returns a row
                     ' for the interior temperature is offered in cbDTm. If a column is missing
