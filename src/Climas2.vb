@@ -280,7 +280,7 @@ Public Class Climas2
         Dim pot_pret As Double
 
         Try
-            For a = 1 To DtSet.Tables(0).Rows.Count - 1
+            For a = 0 To DtSet.Tables(0).Rows.Count - 1
                 ' Only catalogue rows whose correction is "9" are candidates.
                 If DtSet.Tables(0).Rows(a).Item("correction").ToString = "9" Then
                     Factor_e_Dtmf2(a)
