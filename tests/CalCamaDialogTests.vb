@@ -139,6 +139,8 @@ Public Class CalCamaDialogTests
                            Return
                        End If
                        Dim d = CType(f, Embalagem)
+                       d.tbPESPTP.Text = ""
+                       d.Button4dde.PerformClick()
                        d.tbPESPTP.Text = "0"
                        d.Button4dde.PerformClick()
                        stayedOpen = d.Visible
@@ -156,7 +158,30 @@ Public Class CalCamaDialogTests
     End Sub
 
     <Fact>
-    Public Sub Machines_RefusesNoPowerAndAddTheirLoad()
+    Public Sub Packaging_InATunnelAddsThePackagingsHeat()
+        UI.Start("any-serial")
+        Dim c = UI.Run(Function()
+                           UI.Forms.MenuInicial.rbArrefRapido.PerformClick()
+                           Dim r = UI.Forms.CalCama
+                           UI.Type(r.tbToscoComp, "8") : UI.Type(r.tbToscoLarg, "6") : UI.Type(r.tbToscoAlt, "3.5")
+                           UI.Type(r.tbQCAC, "1000") : UI.Type(r.tbDCICLO, "2")
+                           Return r
+                       End Function)
+        WithDialog(c, c.cboxProdEmbalado,
+                   Sub(f)
+                       Dim d = CType(f, Embalagem)
+                       UI.Type(d.tbPESPTP, "10")
+                       d.Button4dde.PerformClick()
+                   End Sub,
+                   Function() 0)
+        Recalculate(c)
+        ' 1000 kg a 2 h cycle, load factor 1.1, 35 -> 0 °C, 10 % cardboard (0.32): product 1000 x 24 / 2 x 90 % x 1.1 x 0.74 x 35 / 0.86 = 357781.40,
+        ' packaging 1000 x 24 / 2 x 10 % x 1.1 x 0.32 x 35 / 0.86 = 17190.70
+        Assert.Equal({357781.4, 17190.7}, UI.Run(Function() {c.tb3, c.tb5}))
+    End Sub
+
+    <Fact>
+    Public Sub Machines_RefuseNoPowerOrHoursOutside1To24AndAddTheirLoad()
         Dim c = CalculatedRoom()
         Dim stayedOpen As Boolean
         Dim tb7 = WithDialog(c, c.cbMaquinas,
@@ -165,12 +190,15 @@ Public Class CalCamaDialogTests
                                  UI.Type(d.tbNHUED, "10")
                                  d.Button4m.PerformClick()
                                  stayedOpen = d.Visible
-                                 UI.Type(d.tbPOTEMP, "2")
+                                 UI.Type(d.tbPOTEMP, "2") : UI.Type(d.tbNHUED, "30")
+                                 d.Button4m.PerformClick()
+                                 stayedOpen = stayedOpen And d.Visible
+                                 UI.Type(d.tbNHUED, "10")
                                  d.Button4m.PerformClick()
                              End Sub,
                              Function() c.tb7)
         Assert.True(stayedOpen)
-        Assert.Equal({"O valor de potência deve ser superior a 0!"}, UI.Messages)
+        Assert.Equal({"O valor de potência deve ser superior a 0!", "A utilização diária deve ser superior a 0h e menor que 24h!"}, UI.Messages)
         ' 2 kW x 1000 x 10 h x 0.86 / 0.86
         Assert.Equal(20000, tb7)
     End Sub

@@ -112,6 +112,25 @@ Public Class CalCamaTests
     End Sub
 
     <Fact>
+    Public Sub RefusedEntries_HideTheButtonOrAreFlagged_AndThrowNothing()
+        Dim c = Open("EN", "rbConsFrescos", "8", "6", "3.5")
+        UI.Run(Sub()
+                   Assert.True(c.bCalcular.Visible)
+                   UI.Type(c.tbToscoComp, "0")
+                   Assert.False(c.bCalcular.Visible)
+                   UI.Type(c.tbToscoComp, "8")
+                   UI.Type(c.tbToscoLarg, "100")
+                   Assert.False(c.bCalcular.Visible)
+                   UI.Messages.Clear()
+                   UI.Type(c.tbNumRenovAuto, "-")
+                   Assert.Equal({"The number of Automatic Renewals must be greater than 0!"}, UI.Messages)
+                   UI.Type(c.tbFuncMotores, "")
+                   UI.Type(c.tbDescongelacaoDiaria, "4")
+                   Assert.Equal("", c.tbFuncMotores.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HeightZero_IsRefusedAsLengthAndWidthAre()
         Dim c = Open("PT", "rbConsCongelados", "8", "6", "0")
         UI.Run(Sub()

@@ -135,6 +135,13 @@ Public Class ClimasTests
                    Assert.Equal({"All the measures of the rough are necessary!"}, UI.Messages)
                    Assert.True(c1.Visible)
                    UI.Type(c1.txtAltura, "3")
+                   UI.Messages.Clear()
+                   UI.Type(c1.TxTtempint, "-")
+                   UI.Type(c1.TxTtempint, "12")
+                   c1.TxTespiso.Text = ""
+                   c1.BtNform2cl1.PerformClick()
+                   Assert.Equal({"Indoor temperature should be between 4ºC and 16ºC!", "Lack of thickness insulation!"}, UI.Messages)
+                   c1.TxTespiso.Text = "80"
                    c1.BtNform2cl1.PerformClick()
                    UI.Forms.Climas2.bVoltarcl2.PerformClick()
                    Assert.True(c1.Visible)

@@ -2,7 +2,7 @@
 ''' Runs the program's forms on one thread of their own with a message loop, as the program does
 ''' (its default form instances belong to the thread that made them), and answers the modal
 ''' windows they open: a message box is recorded and answered, any other modal form is handed to
-''' OnDialog, or closed when there is none.
+''' OnDialog, or closed when there is none; a failure in OnDialog closes the form and Run rethrows it.
 ''' </summary>
 Public Module UI
     Public ReadOnly Messages As New List(Of String)
@@ -11,6 +11,7 @@ Public Module UI
     Public OnDialog As Action(Of Form)
     Public ReadOnly RegistryFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "calcam-tests-registry-" & Process.GetCurrentProcess().Id)
     Private context As SynchronizationContext
+    Private dialogFailure As Exception
     Private ReadOnly handling As New HashSet(Of Form)
 
     Sub New()
@@ -49,6 +50,9 @@ Public Module UI
                 f.BeginInvoke(Sub()
                                   Try
                                       If OnDialog IsNot Nothing Then OnDialog(f) Else f.Close()
+                                  Catch ex As Exception
+                                      dialogFailure = ex
+                                      f.Close()
                                   Finally
                                       handling.Remove(f)
                                   End Try
@@ -68,6 +72,8 @@ Public Module UI
                              failure = ex
                          End Try
                      End Sub, Nothing)
+        If failure Is Nothing Then failure = dialogFailure
+        dialogFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
