@@ -319,7 +319,7 @@ Partial Public Class CalCama
         Nova_CapacArmazenagem.Close()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbDensCarga.Click
+    Private Sub rbDensCarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbDensCarga.Click
         Dim ent As Double
         Dim NovaDensCarga As New Nova_DensCarga
         Nova_DensCarga.ShowDialog()

@@ -306,10 +306,10 @@ Partial Public Class CalCama
         End If
 
     End Sub
-    Private Sub TextBox9_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEspessura.GotFocus
+    Private Sub tbEspessura_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEspessura.GotFocus
         tbEspessura.BackColor = CorTab
     End Sub
-    Private Sub TextBox9_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEspessura.LostFocus
+    Private Sub tbEspessura_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEspessura.LostFocus
         If tbEspessura.Text <> "" Then
             tbEspessura.BackColor = CorUnTab
         Else

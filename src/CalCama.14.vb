@@ -174,7 +174,7 @@ Partial Public Class CalCama
         If calculado = True Then bCalcular.PerformClick()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMedicoesExt.CheckedChanged
+    Private Sub bMedicoesExt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMedicoesExt.CheckedChanged
         ' A change of measurement basis invalidates the computed load density, and volume and area
         ' are recomputed.
         denscarga_calculado = False
@@ -188,7 +188,7 @@ Partial Public Class CalCama
         If calculado = True Then bCalcular.PerformClick()
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMedicoesInt.CheckedChanged
+    Private Sub bMedicoesInt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMedicoesInt.CheckedChanged
         denscarga_calculado = False
         bMedicoesInt.BackColor = Color.LightSteelBlue
         bMedicoesExt.BackColor = Color.Transparent

@@ -256,7 +256,7 @@ Partial Public Class CalCama
     ''' Leave handler for tbEspessura. It checks the value, shows bCalcular when everything is
     ''' ready, and refreshes volume, area and any earlier results.
     ''' </summary>
-    Private Sub TextBox9_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspessura.Leave
+    Private Sub tbEspessura_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbEspessura.Leave
         If tbExterior.Text <> "" And tbInterior.Text <> "" And tbMaxEntProd.Text <> "" And tbMedProdFimCiclo.Text <> "" And tbEspessura.Text <> "" And tbFACCAR.Text <> "" Then
             todos_os_campos = True
         Else

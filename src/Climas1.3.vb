@@ -327,7 +327,7 @@ Partial Public Class Climas1
 
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bHumidadeSim.CheckedChanged
+    Private Sub bHumidadeSim_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bHumidadeSim.CheckedChanged
 
         bHumidadeSim.ForeColor = Color.DarkRed
         bHumidadeNao.ForeColor = Color.Black
@@ -339,7 +339,7 @@ Partial Public Class Climas1
 
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bHumidadeNao.CheckedChanged
+    Private Sub bHumidadeNao_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bHumidadeNao.CheckedChanged
 
         bHumidadeSim.ForeColor = Color.Black
         bHumidadeNao.ForeColor = Color.DarkRed

@@ -101,7 +101,7 @@ Public Class Embalagem
         outraEmbalagemForm.Close()
     End Sub
 
-    Private Sub CheckBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4dde.Click
+    Private Sub Button4dde_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4dde.Click
         ' tbUsar carries the result: 1 means use the packaging and 0 means skip it. The texts are
         ' compared to 0 numerically. Specific heat is checked before percentage, so each click
         ' shows at most one message.

@@ -146,7 +146,7 @@ Public Class Esp_NaoUniforme
 
     End Sub
 
-    Private Sub Temp_Exterior_NaoUniforme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Esp_NaoUniforme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' Enter is swallowed and replaced by a Tab keystroke, so it steps to the next control in
         ' tab order.
         If e.KeyChar = Convert.ToChar(Keys.Return) Then

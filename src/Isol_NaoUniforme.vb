@@ -224,7 +224,7 @@ Public Class Isol_NaoUniforme
     ''' Enter behaves like Tab and moves to the next control. Handled stops the key being processed
     ''' further.
     ''' </summary>
-    Private Sub Temp_Exterior_NaoUniforme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Isol_NaoUniforme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{TAB}")

@@ -9,14 +9,14 @@ Public Class Maquina
     Dim entrada As Boolean = False
     Dim validar As New Validar
 
-    Private Sub Embalagem_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Maquina_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter is consumed and a Tab is sent instead.
         If e.KeyChar = Convert.ToChar(13) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CheckBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4m.Click
+    Private Sub Button4m_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4m.Click
 
         ' Each Text is converted to a number when compared, so the machine is accepted only when
         ' power is nonzero and hours are within the accepted range.

@@ -60,7 +60,7 @@ Public Class Nova_CapacArmazenagem
        
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1ca.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1ca.Click
         Me.Close()
     End Sub
 
