@@ -126,14 +126,14 @@ Partial Public Class CalCama
     ''' before their Text is read. Projects other than CF and AR return 0.
     ''' </summary>
     Function calc_PerdasRespiracao()
-        Dim a0 As Double = CDbl(cbDensCarga.Text) * CDbl(tbVolume.Text)
+        Dim capacidade As Double = CDbl(cbDensCarga.Text) * CDbl(tbVolume.Text)
         ' These use whatever MyConnection currently holds; only C0 to C3 create a new one.
         CRES15()
         CRES0()
 
         Dim rtn_prd As Double
         If MenuInicial.projecto = "CF" Then
-            rtn_prd = ENTDIAPRO() * (Convert.ToDouble(cbcres15.Text) / 1000) + ((a0 - Convert.ToDouble(tbEntDiariaStandard10.Text)) / 100000 * (100 - Convert.ToDouble(tbPESPTP)) * Convert.ToDouble(cbcres0.Text))
+            rtn_prd = ENTDIAPRO() * (Convert.ToDouble(cbcres15.Text) / 1000) + ((capacidade - Convert.ToDouble(tbEntDiariaStandard10.Text)) / 100000 * (100 - Convert.ToDouble(tbPESPTP)) * Convert.ToDouble(cbcres0.Text))
         ElseIf MenuInicial.projecto = "AR" Then
             ' With 24 / (DCICLO * 10000) and 100 / 1000, the average of the two respiration values
             ' is applied per day of the cycle.
@@ -154,14 +154,14 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text)
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As New DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New DataSet
+        SqlComm.Fill(dsProduto)
         ' Fill opens and closes a closed connection by itself, so the connection is closed here
         ' either way.
         MyConnection.Close()
-        cbcres15.DataSource = esmagado.Tables(0)
-        cbcres15.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbcres15.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbcres15.DataSource = dsProduto.Tables(0)
+        cbcres15.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbcres15.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
     End Sub
 
     Private Sub CRES0()
@@ -174,12 +174,12 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text)
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As Object = New Data.DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New Data.DataSet
+        SqlComm.Fill(dsProduto)
         MyConnection.Close()
-        cbcres0.DataSource = esmagado.Tables(0)
-        cbcres0.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbcres0.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbcres0.DataSource = dsProduto.Tables(0)
+        cbcres0.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbcres0.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
 
     End Sub
 
@@ -245,12 +245,12 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text.ToString())
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As New Data.DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New Data.DataSet
+        SqlComm.Fill(dsProduto)
         MyConnection.Close()
-        cbC0.DataSource = esmagado.Tables(0)
-        cbC0.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbC0.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbC0.DataSource = dsProduto.Tables(0)
+        cbC0.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbC0.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
     End Sub
 
     Private Sub C1()
@@ -265,12 +265,12 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text.ToString())
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As New Data.DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New Data.DataSet
+        SqlComm.Fill(dsProduto)
         MyConnection.Close()
-        cbC1.DataSource = esmagado.Tables(0)
-        cbC1.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbC1.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbC1.DataSource = dsProduto.Tables(0)
+        cbC1.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbC1.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
     End Sub
 
     Private Sub C2()
@@ -284,12 +284,12 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text.ToString())
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As New Data.DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New Data.DataSet
+        SqlComm.Fill(dsProduto)
         MyConnection.Close()
-        cbC2.DataSource = esmagado.Tables(0)
-        cbC2.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbC2.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbC2.DataSource = dsProduto.Tables(0)
+        cbC2.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbC2.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
     End Sub
 
     Private Sub C3()
@@ -303,12 +303,12 @@ Partial Public Class CalCama
         SqlComm.SelectCommand.Parameters.AddWithValue("?", cbProduto.Text.ToString())
 
         SqlComm.TableMappings.Add("Table", "Excel")
-        Dim esmagado As New Data.DataSet
-        SqlComm.Fill(esmagado)
+        Dim dsProduto As New Data.DataSet
+        SqlComm.Fill(dsProduto)
         MyConnection.Close()
-        cbC3.DataSource = esmagado.Tables(0)
-        cbC3.DisplayMember = esmagado.Tables(0).Columns(0).ColumnName
-        cbC3.ValueMember = esmagado.Tables(0).Columns(0).ColumnName
+        cbC3.DataSource = dsProduto.Tables(0)
+        cbC3.DisplayMember = dsProduto.Tables(0).Columns(0).ColumnName
+        cbC3.ValueMember = dsProduto.Tables(0).Columns(0).ColumnName
     End Sub
 
 
