@@ -4,6 +4,7 @@ Public Class Embalagem
     Dim ds_Embalagens As New DataSet
     Dim path As String = CalCam.AppPath() + "\Calcam.mdb"
     Private entrada As Boolean = False
+    Dim validar As New Validar
 
     Private Sub Embalagem_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
@@ -105,16 +106,16 @@ Public Class Embalagem
         ' tbUsar carries the result: 1 means use the packaging and 0 means skip it. The texts are
         ' compared to 0 numerically. Specific heat is checked before percentage, so each click
         ' shows at most one message.
-        If ValorNumerico(tbPESPTP.Text) <> 0 And ValorNumerico(tbCPEMB.Text) <> 0 Then
+        If validar.valor_numerico(tbPESPTP.Text) <> 0 And validar.valor_numerico(tbCPEMB.Text) <> 0 Then
             tbUsar.Text = 1
             Me.Close()
         Else
-            If ValorNumerico(tbCPEMB.Text) = 0 Then
+            If validar.valor_numerico(tbCPEMB.Text) = 0 Then
                 MsgBox("O calor específico deve ser superior a 0!", MsgBoxStyle.Information)
                 tbCPEMB.Text = ""
                 tbCPEMB.Focus()
             Else
-                If ValorNumerico(tbPESPTP.Text) = 0 Then
+                If validar.valor_numerico(tbPESPTP.Text) = 0 Then
                     MsgBox("A percentagem da embalagem no peso total do produto deve ser superior a 0!", MsgBoxStyle.Information)
                     tbPESPTP.Text = ""
                     tbPESPTP.Focus()
@@ -127,12 +128,6 @@ Public Class Embalagem
         tbUsar.Text = 0
         Me.Close()
     End Sub
-
-    Private Function ValorNumerico(ByVal texto As String) As Double
-        Dim valor As Double
-        Double.TryParse(texto, valor)
-        Return valor
-    End Function
 
     Private Sub tbPESPTP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbPESPTP.KeyPress
         If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack Then
@@ -150,7 +145,7 @@ Public Class Embalagem
     Private Sub tbCPEMB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbCPEMB.Leave
         If tbCPEMB.Text <> "" Then
             ' Anything below 0.1, including 0, is refused.
-            If ValorNumerico(tbCPEMB.Text) < 0.1 Then
+            If validar.valor_numerico(tbCPEMB.Text) < 0.1 Then
                 tbCPEMB.BackColor = Color.Silver
                 tbCPEMB.Focus()
                 MsgBox("O valor do Calor Específico deve ser maior que 0!")

@@ -20,12 +20,12 @@ Public Class Maquina
 
         ' Each Text is converted to a number when compared, so the machine is accepted only when
         ' power is nonzero and hours are within the accepted range.
-        If (ToNumber(tbPOTEMP.Text) <> 0 And ToNumber(tbNHUED.Text) >= 1 And ToNumber(tbNHUED.Text) <= 24) = True Then
+        If (validar.valor_numerico(tbPOTEMP.Text) <> 0 And validar.valor_numerico(tbNHUED.Text) >= 1 And validar.valor_numerico(tbNHUED.Text) <= 24) = True Then
             ' tbUsar holds 1 when the machine is used and 0 when Button1m is pressed.
             tbUsar.Text = 1
             Me.Close()
         Else
-            If ToNumber(tbPOTEMP.Text) = 0 Then
+            If validar.valor_numerico(tbPOTEMP.Text) = 0 Then
                 tbPOTEMP.BackColor = Color.Silver
                 tbPOTEMP.Focus()
                 MsgBox("O valor de potência deve ser superior a 0!")
@@ -33,7 +33,7 @@ Public Class Maquina
                 tbPOTEMP.BackColor = Color.GhostWhite
             End If
             ' Accepted hours run from 1 to 24 inclusive.
-            If ToNumber(tbNHUED.Text) < 1 Or ToNumber(tbNHUED.Text) > 24 Then
+            If validar.valor_numerico(tbNHUED.Text) < 1 Or validar.valor_numerico(tbNHUED.Text) > 24 Then
                 tbNHUED.BackColor = Color.Silver
                 tbNHUED.Focus()
                 MsgBox("A utilização diária deve ser superior a 0h e menor que 24h!")
@@ -43,14 +43,6 @@ Public Class Maquina
         End If
 
     End Sub
-
-    Private Function ToNumber(ByVal valor As String) As Double
-        Dim resultado As Double
-        If Double.TryParse(valor, resultado) Then
-            Return resultado
-        End If
-        Return 0
-    End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1m.Click
         tbUsar.Text = 0

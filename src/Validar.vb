@@ -19,4 +19,13 @@ Public Class Validar
         Return Integer.TryParse(texto, Globalization.NumberStyles.AllowLeadingSign, Globalization.CultureInfo.CurrentCulture, valor) AndAlso Not texto.StartsWith("+")
     End Function
 
+    ''' <summary>
+    ''' The number written in the current culture; 0 for "" or any other text.
+    ''' </summary>
+    Public Function valor_numerico(ByVal texto As String) As Double
+        Dim valor As Double
+        Double.TryParse(texto, valor)
+        Return valor
+    End Function
+
 End Class
