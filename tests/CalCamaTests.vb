@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Job 6: the cold-room / tunnel calculation (CalCama) as the start menu opens it. Expected figures
 ''' are worked out from src/Calcam.sql and src/cpsdbci.sql with the formulas of CalCama's Calculate,
-''' InsulationLoss and Loads pieces and CalCam.vb; tb1..tb8 are loads / 0.86, the balance is their sum / (tbTempFuncComp - 3), and a
-''' model is kept when f * QSm * 0.97 (R449A) lies within ±10 % of
+''' InsulationLoss and Loads pieces and CalCam.vb; tb1..tb8 are loads / 0.86, the balance is their
+''' sum / (tbTempFuncComp - 3), and a model is kept when f * QSm * 0.97 (R449A) lies within ±10 % of
 ''' (sum + 22 or 24 h * Vent_pot + defrosts * Desc_pot * 1000 / 2) / tbTempFuncComp * (1 + safety margin),
 ''' f being the CCM factor of the model's correction letter, DTm 5, at the interior temperature.
 ''' </summary>
