@@ -94,9 +94,9 @@ Partial Public Class CalCama
         End If
 
         If tbExterior.Text <> "" Then
-            ' Values up to and including 50 go on to the format checks. Anything above 50 is
-            ' cleared.
-            If CDbl(tbExterior.Text) <= 50 Then
+            ' Values up to and including 50, and text that is no number, go on to the format
+            ' checks. Anything above 50 is cleared.
+            If Not IsNumeric(tbExterior.Text) OrElse CDbl(tbExterior.Text) <= 50 Then
                 If validar.valida_num_neg(tbExterior.Text) = False Then
                     tbExterior.BackColor = Color.Silver
                     tbExterior.Focus()
@@ -146,11 +146,12 @@ Partial Public Class CalCama
         End If
 
         If tbInterior.Text <> "" Then
-            ' The interior temperature must lie between -40 and 8 inclusive.
-            If CDbl(tbInterior.Text) >= -40 And CDbl(tbInterior.Text) <= 8 Then
+            ' The interior temperature must lie between -40 and 8 inclusive. Text that is no
+            ' number goes on to the format checks, which refuse it.
+            If Not IsNumeric(tbInterior.Text) OrElse (CDbl(tbInterior.Text) >= -40 And CDbl(tbInterior.Text) <= 8) Then
                 ' In the CF project a value below -2 only raises a warning. If it passes the
                 ' format checks, it is still accepted.
-                If CDbl(tbInterior.Text) < -2 And MenuInicial.projecto = "CF" Then
+                If IsNumeric(tbInterior.Text) AndAlso CDbl(tbInterior.Text) < -2 And MenuInicial.projecto = "CF" Then
                     If language = "PT" Then
                         MsgBox("Para congelados recomendamos usar a câmara de conservação de congelados!")
                     Else
@@ -205,13 +206,14 @@ Partial Public Class CalCama
             todos_os_campos = False
         End If
 
-        ' The max entry temperature is only checked when the end-of-cycle temperature is filled
-        ' in. Otherwise nothing in this handler runs.
-        If tbMedProdFimCiclo.Text <> "" Then
+        ' The max entry temperature is only checked when the end-of-cycle temperature holds a
+        ' number. Otherwise nothing in this handler runs.
+        If IsNumeric(tbMedProdFimCiclo.Text) Then
             If tbMaxEntProd.Text <> "" Then
                 ' End-of-cycle must be strictly below max entry, so equal values fail. For
-                ' example, 5 and 5 is refused, while 4 and 5 is accepted.
-                If CDbl(tbMedProdFimCiclo.Text) < CDbl(tbMaxEntProd.Text) Then
+                ' example, 5 and 5 is refused, while 4 and 5 is accepted. Text that is no number
+                ' goes on to the format checks, which refuse it.
+                If Not IsNumeric(tbMaxEntProd.Text) OrElse CDbl(tbMedProdFimCiclo.Text) < CDbl(tbMaxEntProd.Text) Then
                     If validar.valida_num_neg(tbMaxEntProd.Text) = False Then
                         tbMaxEntProd.BackColor = Color.Silver
                         tbMaxEntProd.Focus()
@@ -261,13 +263,14 @@ Partial Public Class CalCama
             todos_os_campos = False
         End If
 
-        ' This mirrors the max entry check. It only applies when the max entry temperature is
-        ' filled in.
-        If tbMaxEntProd.Text <> "" Then
+        ' This mirrors the max entry check. It only applies when the max entry temperature holds
+        ' a number.
+        If IsNumeric(tbMaxEntProd.Text) Then
             If tbMedProdFimCiclo.Text <> "" Then
                 ' This uses the same strict ordering as the max entry handler, so either field can
-                ' end up holding the failing value.
-                If CDbl(tbMedProdFimCiclo.Text) < CDbl(tbMaxEntProd.Text) Then
+                ' end up holding the failing value. Text that is no number goes on to the format
+                ' checks, which refuse it.
+                If Not IsNumeric(tbMedProdFimCiclo.Text) OrElse CDbl(tbMedProdFimCiclo.Text) < CDbl(tbMaxEntProd.Text) Then
                     If validar.valida_num_neg(tbMedProdFimCiclo.Text) = False Then
                         tbMedProdFimCiclo.BackColor = Color.Silver
                         tbMedProdFimCiclo.Focus()

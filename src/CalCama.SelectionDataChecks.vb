@@ -107,9 +107,9 @@ Partial Public Class CalCama
             Else
 
                 ' Every branch below ends with defrost set to 24 minus motor hours. For example,
-                ' 18 motor hours give 6 hours of defrost. An empty defrost field is left
-                ' untouched.
-                If tbDescongelacaoDiaria.Text <> "" Then
+                ' 18 motor hours give 6 hours of defrost. An empty or non-numeric defrost field is
+                ' left untouched.
+                If IsNumeric(tbDescongelacaoDiaria.Text) Then
                     If Convert.ToDecimal(tbDescongelacaoDiaria.Text) > Convert.ToDecimal(tbFuncMotores.Text) Then
                         If Convert.ToDecimal(tbDescongelacaoDiaria.Text) - Convert.ToDecimal(tbFuncMotores.Text) <> 0 Then
                             ' The Double result is written into Text through implicit conversion
@@ -164,9 +164,9 @@ Partial Public Class CalCama
                 End If
 
             Else
-                ' Like the motor handler, this comparison runs only when tbFuncMotores holds
-                ' text.
-                If tbFuncMotores.Text <> "" Then
+                ' Like the motor handler, this comparison runs only when tbFuncMotores holds a
+                ' number.
+                If IsNumeric(tbFuncMotores.Text) Then
                     If Convert.ToDecimal(tbDescongelacaoDiaria.Text) > Convert.ToDecimal(tbFuncMotores.Text) Then
                         If Convert.ToDecimal(tbDescongelacaoDiaria.Text) - Convert.ToDecimal(tbFuncMotores.Text) <> 0 Then
                             tbFuncMotores.Text = 24 - CDbl(tbDescongelacaoDiaria.Text)

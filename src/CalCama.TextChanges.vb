@@ -30,9 +30,9 @@ Partial Public Class CalCama
                 tbDescongelacaoDiaria.Text = 0
             Else
                 ' Daily defrost time is the part of the day the motors are not running. For
-                ' example, 18 h of motor operation gives 6 h. A non-numeric motor-hours entry
-                ' makes this conversion throw.
-                tbDescongelacaoDiaria.Text = (24 - tbFuncMotores.Text)
+                ' example, 18 h of motor operation gives 6 h. An empty or non-numeric motor-hours
+                ' entry leaves the defrost field as it is.
+                If IsNumeric(tbFuncMotores.Text) Then tbDescongelacaoDiaria.Text = (24 - tbFuncMotores.Text)
             End If
         End If
 

@@ -127,6 +127,16 @@ Public Class CalCamaTests
                    UI.Type(c.tbFuncMotores, "")
                    UI.Type(c.tbDescongelacaoDiaria, "4")
                    Assert.Equal("", c.tbFuncMotores.Text)
+                   c.cbDescongelacao.Text = "Air Circulation" : c.cbDescongelacao.Text = "Electrical"
+                   Assert.Equal("", c.tbDescongelacaoDiaria.Text)
+                   UI.Type(c.tbDescongelacaoDiaria, ".") : UI.Type(c.tbFuncMotores, "20")
+                   Assert.Equal(".", c.tbDescongelacaoDiaria.Text)
+                   For Each box In {c.tbExterior, c.tbInterior, c.tbMaxEntProd, c.tbMedProdFimCiclo}
+                       Dim kept = box.Text
+                       UI.Type(box, "-")
+                       Assert.Equal("", box.Text)
+                       UI.Type(box, kept)
+                   Next
                End Sub)
     End Sub
 
