@@ -309,14 +309,6 @@ Partial Public Class CalCama
             tbArea.Text = Math.Round(Convert.ToDecimal(Arranque.oCalCam.CalculaArea(tbToscoComp.Text, tbToscoLarg.Text)), 2)
         End If
 
-        ' The material changes below come after this recalculation, so they only take effect on
-        ' the next calculation.
-        If calculado = True Then
-
-            bCalcular.PerformClick()
-
-        End If
-
         Esp_NaoUniforme.Close()
 
         ' The floor is handled through the construction type here. The check that follows covers
@@ -444,6 +436,14 @@ Partial Public Class CalCama
                 MsgBox("East Insulation Type Will Be Changed!")
                 MatEste = cbIsolamento.Text
             End If
+
+        End If
+
+        ' The calculation reruns after the material changes above, so the results shown take them
+        ' in.
+        If calculado = True Then
+
+            bCalcular.PerformClick()
 
         End If
 

@@ -51,9 +51,6 @@ Partial Public Class CalCama
             tbVolume.Text = Math.Round(CDec(Arranque.oCalCam.CalculaVolume(tbToscoComp.Text, tbToscoLarg.Text, tbToscoAlt.Text)), 2)
             tbArea.Text = Math.Round(CDec(Arranque.oCalCam.CalculaArea(tbToscoComp.Text, tbToscoLarg.Text)), 2)
         End If
-        ' This recalculation runs before the thickness corrections below. Those corrections only
-        ' affect the next calculation, or the one triggered when SelectedIndex changes.
-        If calculado = True Then bCalcular.PerformClick()
         ' Close only after the dialog combos have been read.
         Isol_NaoUniforme.Close()
 
@@ -145,7 +142,9 @@ Partial Public Class CalCama
                 EspEste = CDbl(tbEspessura.Text)
             End If
         End If
-
+        ' The recalculation runs after the thickness corrections above, so the results shown take
+        ' them in.
+        If calculado = True Then bCalcular.PerformClick()
 
     End Sub
 

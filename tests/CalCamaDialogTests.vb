@@ -97,11 +97,25 @@ Public Class CalCamaDialogTests
                                Sub(f)
                                    Dim d = CType(f, Esp_NaoUniforme)
                                    offered = d.tbEspNorte.Text
+                                   UI.Type(d.tbEspOeste, "0")
                                    d.Button4enu.PerformClick()
                                End Sub,
                                Function() c.MatNorte)
         Assert.Equal("0", offered)
         Assert.Equal("No Insulation", north)
+        ' West at 0 mm is uninsulated too, and the result shown already counts it so.
+        tb1 = UI.Run(Function() c.tb1)
+        Recalculate(c)
+        Assert.Equal(UI.Run(Function() c.tb1), tb1)
+
+        ' Insulating the north face again gives it the room's thickness, and the result shown already counts it.
+        tb1 = WithDialog(c, c.bIsol2, Sub(f)
+                                          Dim d = CType(f, Isol_NaoUniforme)
+                                          d.cbIsolNorte.Text = "Polystyrene - 24 kg/m3"
+                                          d.Button4inu.PerformClick()
+                                      End Sub, Function() c.tb1)
+        Recalculate(c)
+        Assert.Equal(UI.Run(Function() c.tb1), tb1)
     End Sub
 
     <Fact>
