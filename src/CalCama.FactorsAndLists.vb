@@ -108,8 +108,8 @@ Partial Public Class CalCama
                 testa_dtmf = False
             End If
         Catch ex As Exception
-            ' If anything throws after evap_DT was found, testa_dtmf keeps its value from the
-            ' previous call.
+            ' A row that throws after evap_DT was found is not offered.
+            testa_dtmf = False
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "erro dtmf2!")
         End Try
 
@@ -138,7 +138,8 @@ Partial Public Class CalCama
         Else
             '-------------------------------------------------------------
 
-            If cbSeleccao.Text = "DTm" Then
+            ' Pumped NH3 reads the DTm sheet even when DT1 is selected, as Ver_DT_Validos does.
+            If cbSeleccao.Text = "DTm" Or (cbSeleccao.Text = "DT1" And (cbGas.Text = "NH3 (Bombado)" Or cbGas.Text = "NH3 (Pump)")) Then
                 orientacao = "CCM"
             Else
                 orientacao = "CC1"

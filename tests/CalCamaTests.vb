@@ -84,6 +84,18 @@ Public Class CalCamaTests
         '      out: PLANO 1129-4 8.43, CUBICO 1169-4 8.58, 1839-4 13.49 > 12.42, GELO 1231-3 8.70, 1872-3 13.28
         Calculate(c, {38712.83, 17323.07, 63732.56, 14094.42, 0, 270.06, 0, 576}, 10362.23, 12.06,
                   {"CUBICO/E 1466-4", "CUBICO/E 1642-4", "GELO/E 1415-4", "GELO/E 1627-4"})
+
+        ' Pumped NH3 reads the DTm sheet under DT1 too, so both select the same models at the same DT.
+        Dim pumped = Function(selection As String)
+                         c.cbSeleccao.SelectedIndex = c.cbSeleccao.FindStringExact(selection)
+                         c.cbGas.SelectedIndex = c.cbGas.FindStringExact("NH3 (Bombado)")
+                         c.cbDTm.Text = "5"
+                         c.bCalcular.PerformClick()
+                         Return c.dgGrid1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Model").Value)).ToArray()
+                     End Function
+        Dim withDTm = UI.Run(Function() pumped("DTm"))
+        Assert.NotEmpty(withDTm)
+        Assert.Equal(withDTm, UI.Run(Function() pumped("DT1")))
     End Sub
 
     <Fact>
