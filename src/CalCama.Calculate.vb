@@ -76,11 +76,13 @@ Partial Public Class CalCama
         If tbToscoComp.Text <> "" And tbToscoAlt.Text <> "" And tbToscoLarg.Text <> "" Then
             If validar.valida_numeric(tbToscoAlt.Text) = True And validar.valida_numeric(tbToscoComp.Text) = True And validar.valida_numeric(tbToscoLarg.Text) = True Then
                 ' With interior measurements, the insulation thickness (entered in mm) is added to
-                ' get the rough dimensions in metres, e.g. 5 m plus 100 mm gives 5.1 m.
+                ' get the rough dimensions in metres, once per insulated face, e.g. 5 m with 100 mm
+                ' on both walls gives 5.2 m. With bEsp disabled the floor has no insulation, so the
+                ' height gains the ceiling's thickness alone.
                 If bMedicoesInt.Checked = True Then
                     If bEsp.Enabled = False Then
-                        oCalCam.LargTosco = CDbl(tbToscoLarg.Text) + tbEspessura.Text / 1000
-                        oCalCam.CompTosco = CDbl(tbToscoComp.Text) + tbEspessura.Text / 1000
+                        oCalCam.LargTosco = CDbl(tbToscoLarg.Text) + tbEspessura.Text * 2 / 1000
+                        oCalCam.CompTosco = CDbl(tbToscoComp.Text) + tbEspessura.Text * 2 / 1000
                         oCalCam.AltTosco = CDbl(tbToscoAlt.Text) + tbEspessura.Text / 1000
                     Else
                         ' Per-face thicknesses are used here, and each dimension grows by its two

@@ -9,6 +9,8 @@ Partial Public Class CalCama
         Dim AparelhosSelecionados As Integer = 0
         ' Selections are ignored unless entrada is set.
         If entrada Then
+            ' The calculation empties the chosen list, so it runs before the pick is added.
+            bCalcular.PerformClick()
             If cbAparelhosGama.Text = "todos" Then
                 ' Starts at 1 so the entry at index 0 is never added.
                 For a = 1 To cbAparelhosGama.Items.Count - 1
@@ -50,7 +52,6 @@ Partial Public Class CalCama
                     End If
                 End If
             End If
-            bCalcular.PerformClick()
         End If
     End Sub
 
@@ -74,16 +75,16 @@ Partial Public Class CalCama
     ''' </summary>
     Public Function ve_gama_existe_lbAparelhosEscolhidos() As Boolean
         Dim gama_repetida As Boolean = False
-        Dim ind_gama As Integer
         Dim aparelhosescolhidos As Integer = lbAparelhosEscolhidos.Items.Count - 1
         For a = 1 To cbAparelhosGama.Items.Count - 1
+            Dim ind_gama As Integer = -1
             For j = 0 To aparelhosescolhidos
                 If cbAparelhosGama.Items(a).ToString = lbAparelhosEscolhidos.Items(j).ToString Then
                     gama_repetida = True
                     ind_gama = j
                 End If
             Next
-            If gama_repetida = True Then
+            If ind_gama > -1 Then
                 lbAparelhosEscolhidos.Items.RemoveAt(ind_gama)
                 ' Shrinks the inner loop bound after a removal so that j stays inside the list.
                 aparelhosescolhidos -= 1
@@ -107,7 +108,7 @@ Partial Public Class CalCama
             For a = 0 To dgGrid1.Rows.Count - 1
                 For b = 0 To lbAparelhosEscolhidos.Items.Count - 1
                     If dgGrid1.Rows(a).Cells(1).Value.ToString = lbAparelhosEscolhidos.Items(b).ToString Then
-                        gama_repetida = True
+                        Return True
                     Else
                         gama_repetida = False
                     End If
