@@ -96,7 +96,9 @@ Public Class Embalagem
         outraEmbalagemForm.ShowDialog()
 
         ' ShowDialog blocks until the custom dialog is hidden, so its fields are read only after
-        ' the user finishes there.
+        ' the user finishes there. The list takes only its own entries, so a named packaging is
+        ' added to the table it is bound to before it is chosen.
+        If outraEmbalagemForm.tbOutraEmbalagem.Text <> "" Then ds_Embalagens.Tables(0).Rows.Add(outraEmbalagemForm.tbOutraEmbalagem.Text, validar.valor_numerico(outraEmbalagemForm.tbCPEMB.Text))
         cbProdEmbalado.Text = outraEmbalagemForm.tbOutraEmbalagem.Text
         tbCPEMB.Text = outraEmbalagemForm.tbCPEMB.Text
         outraEmbalagemForm.Close()

@@ -163,6 +163,7 @@ Public Class CalCamaDialogTests
                        d.Button4dde.PerformClick()
                    End Sub,
                    Function() 0)
+        Assert.Equal("Crate", UI.Run(Function() c.cbProdEmbalado))
         Assert.True(stayedOpen)
         Assert.Equal("A percentagem da embalagem no peso total do produto deve ser superior a 0!", UI.Messages(0))
         Assert.Contains("O valor do Calor Específico deve ser maior que 0!", UI.Messages)
