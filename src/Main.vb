@@ -75,10 +75,9 @@ Public Class Main
             language = "EN"
         End If
 
-        ' Any failure in this block is swallowed, for example a missing or locked BDLanguages.mdb
-        ' or a rejected password. DS_Main then keeps what it held before, which is Nothing on the
-        ' first load. The later call to languages reads DS_Main.Tables and depends on it having
-        ' been filled here.
+        ' Any failure in this block, for example a missing or locked BDLanguages.mdb or a rejected
+        ' password, is shown and ends the program: the later call to languages, and every form's
+        ' Load, read DS_Main.Tables and depend on it having been filled here.
         Try
             ' The Jet 4.0 OLE DB provider exists only for 32-bit processes, so this load can
             ' succeed only when the application runs as 32-bit. The database password is passed in
@@ -100,9 +99,11 @@ Public Class Main
             ' so MyConnectionMain does not stay open after this call. The single result table
             ' becomes Tables(0), which is how languages finds it.
             MyCommand.Fill(DS_Main)
-            Arranque.MyConnection.Close()
+            MyConnectionMain.Close()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
+            End
         End Try
 
       
