@@ -13,9 +13,9 @@ Partial Public Class Climas1
 #Region "Calculation For Compressors"
     Private Sub tbTempFuncComp_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTempFuncComp.Leave
         ' Stores hours per day as a percentage of 24 hours, to two decimals. For example, 18 h
-        ' gives 1800 / 24 = 75.00 and 20 h gives 83.33. Empty or non-numeric text makes CDbl
-        ' throw.
-        TempoFuncComp = Decimal.Round(Convert.ToDecimal(CDbl(tbTempFuncComp.Text) * 100) / 24, 2)
+        ' gives 1800 / 24 = 75.00 and 20 h gives 83.33. Empty or non-numeric text keeps the
+        ' previous value.
+        If IsNumeric(tbTempFuncComp.Text) Then TempoFuncComp = Decimal.Round(Convert.ToDecimal(CDbl(tbTempFuncComp.Text) * 100) / 24, 2)
     End Sub
 #End Region
 
@@ -29,7 +29,7 @@ Partial Public Class Climas1
     End Sub
 
     Private Sub tbFuncMotores_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbFuncMotores.Leave
-        TempoFuncMot = Decimal.Round(Convert.ToDecimal(CDbl(tbFuncMotores.Text) * 100) / 24, 2)
+        If IsNumeric(tbFuncMotores.Text) Then TempoFuncMot = Decimal.Round(Convert.ToDecimal(CDbl(tbFuncMotores.Text) * 100) / 24, 2)
     End Sub
 #End Region
 
@@ -55,6 +55,8 @@ Partial Public Class Climas1
     ''' </summary>
     Private Sub medidas()
 
+        ' With a dimension missing, area and volume keep their previous values.
+        If txtComprimento.Text = "" Or txtLargura.Text = "" Or txtAltura.Text = "" Then Exit Sub
         If (bMedicoesInt.Checked = True) Then
 
             ' Converting through Decimal rounds each dimension to two decimals with
@@ -65,6 +67,8 @@ Partial Public Class Climas1
 
         ElseIf (BtNespisosim.Checked = True) Then
 
+            ' So does an empty uniform thickness.
+            If TxTespiso.Text = "" Then Exit Sub
             ' Uniform insulation is entered in millimetres and subtracted from both sides of each
             ' dimension, so 5 m with 100 mm becomes 5 - 100 * 2 / 1000 = 4.8 m.
             comprimento = Convert.ToDouble(Decimal.Round(Convert.ToDecimal(Convert.ToDouble(txtComprimento.Text) - (Convert.ToDouble(TxTespiso.Text) * 2 / 1000)), 2))
@@ -118,16 +122,13 @@ Partial Public Class Climas1
 
                 End If
 
-                ' The reset does not call medidas, so area and volume are not recalculated from
-                ' this value here.
+                ' Area and volume are then recalculated from the 10 put in its place.
                 TxTespisonorte.Text = 10
 
-            Else
-
-                ' Recalculates only once all six wall thicknesses are filled.
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            ' Recalculates only once all six wall thicknesses are filled.
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 
@@ -151,11 +152,9 @@ Partial Public Class Climas1
 
                 TxTespisosul.Text = 10
 
-            Else
-
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 
@@ -179,11 +178,9 @@ Partial Public Class Climas1
 
                 TxTespisooeste.Text = 10
 
-            Else
-
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 
@@ -207,11 +204,9 @@ Partial Public Class Climas1
 
                 TxTespisoeste.Text = 10
 
-            Else
-
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 
@@ -235,11 +230,9 @@ Partial Public Class Climas1
 
                 TxTespisotecto.Text = 10
 
-            Else
-
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 
@@ -263,11 +256,9 @@ Partial Public Class Climas1
 
                 TxTespisochao.Text = 10
 
-            Else
-
-                If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
-
             End If
+
+            If (Not TxTespisonorte.Text = "" And Not TxTespisosul.Text = "" And Not TxTespisooeste.Text = "" And Not TxTespisoeste.Text = "" And Not TxTespisochao.Text = "" And Not TxTespisotecto.Text = "") Then medidas()
 
         End If
 

@@ -64,9 +64,14 @@ Public Class ClimasTests
                    Dim c1 = OpenRoom(False)
                    c1.bMedicoesExt.Checked = True
                    c1.BtNespisonao.Checked = True
-                   UI.Type(c1.txtComprimento, "6") : UI.Type(c1.txtLargura, "5") : UI.Type(c1.txtAltura, "3.2")
+                   c1.txtComprimento.Text = ""
                    UI.Type(c1.TxTespisonorte, "80") : UI.Type(c1.TxTespisosul, "120") : UI.Type(c1.TxTespisooeste, "80")
                    UI.Type(c1.TxTespisoeste, "80") : UI.Type(c1.TxTespisotecto, "100") : UI.Type(c1.TxTespisochao, "100")
+                   UI.Type(c1.txtComprimento, "6") : UI.Type(c1.txtLargura, "5") : UI.Type(c1.txtAltura, "3.2")
+                   ' 5 mm is raised to 10: (6 - 0.13) x (5 - 0.16) = 28.41
+                   UI.Type(c1.TxTespisonorte, "5")
+                   Assert.Equal("28.41", c1.tbArea.Text)
+                   UI.Type(c1.TxTespisonorte, "80")
                    c1.BtNform2cl1.PerformClick()
                    Dim c2 = UI.Forms.Climas2
                    ' 6 - (80 + 120)/1000 = 5.8, 5 - 0.16 = 4.84, 3.2 - 0.2 = 3 ("80" & "120" would take 80.12 m)
@@ -139,6 +144,9 @@ Public Class ClimasTests
                    UI.Type(c1.TxTtempint, "-")
                    UI.Type(c1.TxTtempint, "12")
                    c1.TxTespiso.Text = ""
+                   c1.bMedicoesExt.Checked = True : c1.bMedicoesInt.Checked = True
+                   UI.Type(c1.tbTempFuncComp, "") : UI.Type(c1.tbFuncMotores, "")
+                   UI.Type(c1.tbTempFuncComp, "24") : UI.Type(c1.tbFuncMotores, "24")
                    c1.BtNform2cl1.PerformClick()
                    Assert.Equal({"Indoor temperature should be between 4ºC and 16ºC!", "Lack of thickness insulation!"}, UI.Messages)
                    c1.TxTespiso.Text = "80"
