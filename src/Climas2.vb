@@ -370,7 +370,8 @@ Public Class Climas2
             testa_dtmf = True
 
         Catch ex As Exception
-
+            ' A row that cannot be worked out is not offered.
+            testa_dtmf = False
         End Try
     End Sub
     Public Function ve_gama(ByVal cbevaporador As String, ByVal a As String) As String

@@ -54,6 +54,12 @@ Public Class ClimasTests
                                 {c2.LbLventiladores.Text, c2.LbLhumidade.Text, c2.LbLtotal.Text, c2.LbLdt.Text, c2.LbLpotencia.Text, c2.tbWPretendido.Text, c2.tbBalancoTermico.Text, c2.LbLr1.Text, c2.LbLr2.Text, c2.LbLr3.Text})
                    ' 13407/60556 = 22.14 %, air 17523/60556 = 28.94 %, fans 3360/60556 = 5.55 %
                    Assert.Equal({"22.14", "28.94", "5.55", "100"}, {c2.LbLp1.Text, c2.LbLp2.Text, c2.LbLp6.Text, c2.LbLptotal.Text})
+
+                   ' No unit at 0 units: every row is left out, and the list is emptied.
+                   UI.Messages.Clear()
+                   UI.Type(c2.TxTnevap, "0")
+                   Assert.Equal(0, c2.dgGrid1.Rows.Count)
+                   Assert.Equal({"Nenhum aparelho seleccionado! Reveja valores escolhidos."}, UI.Messages)
                End Sub)
     End Sub
 
