@@ -305,8 +305,9 @@ Partial Public Class CalCam4
 
 
         ' The curve is sampled at volumes 4 to 10 in steps of 1, 10 to 100 in steps of 5, and 100
-        ' to 650 in steps of 50. A volume of exactly 10 falls only in this block, and exactly 100
-        ' only in the last one. Below 4, no block runs and the R1 boxes keep their earlier values.
+        ' to 650 in steps of 50. A volume of exactly 10 falls only in this block, where the point
+        ' at 10 itself is taken, and exactly 100 only in the last one. Below 4, no block runs and
+        ' the R1 boxes keep their earlier values.
         If tbVolumeInterior.Text <= 10 And tbVolumeInterior.Text >= 4 Then
             For i As Integer = 4 To 10
                 For b = 0 To DS_Sel_Graph.Tables(0).Rows.Count - 1
@@ -316,9 +317,9 @@ Partial Public Class CalCam4
                         penultimo = DS_Sel_Graph.Tables(0).Rows(b).Item("Wm3")
                     End If
                 Next
-                ' jacontado makes only the first grid point above the volume write the boxes.
+                ' jacontado makes only the first grid point at or above the volume write the boxes.
                 ' Later iterations only shift ultimo.
-                If i > CalCama.tbVolume.Text And Not jacontado Then
+                If i >= CalCama.tbVolume.Text And Not jacontado Then
                     ' Linear interpolation between the previous grid point (ultimo) and the
                     ' current one (penultimo), with step 1 in this range. With interior volume
                     ' 7.5, Wm3 = 30 at volume 7 and Wm3 = 28 at volume 8, the value is 30 - (30 -

@@ -86,6 +86,13 @@ Public Class ResultsTests
                    Assert.NotNull(f.PictureBox1.Image)
                End Sub)
         Assert.Equal({"Selection outside of the averages. Consult Norvento!"}, UI.Messages)
+        ' 2.5 x 2 x 2 = 10 m3: the point at 10 itself, 114.4 W/m3.
+        c = Calculate("rbConsFrescos", "2.5", "2", "2")
+        UI.Run(Sub()
+                   c.Button1.PerformClick()
+                   Dim f = UI.Forms.CalCam4
+                   Assert.Equal({"97.24", "114.4", "131.56"}, {f.tbR1_085.Text, f.tbR1_100.Text, f.tbR1_115.Text})
+               End Sub)
     End Sub
 
     <Fact>
